@@ -1,0 +1,56 @@
+Partial Class frmTakbulim
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents lblPeula As Label
+    Friend WithEvents dtgTakbulim As DataGridView
+    Friend WithEvents btnBitul As Button
+    Friend WithEvents btnPrintTakbulimList As Button
+    Friend WithEvents txtTo As DateTimePicker
+    Friend WithEvents txtFrom As DateTimePicker
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents btnShow As Button
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents lblSachSchum As Label
+    Friend WithEvents lblCount As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents btnUpdate As Button
+    Friend WithEvents btnSave As Button
+    Friend WithEvents btnDelete As Button
+    Friend WithEvents txtSearch As TextBox
+    Friend WithEvents lblSearch As Label
+    Friend WithEvents btnVideo As Button
+    Friend WithEvents dtgDayarListTakbulim As DataGridView
+    Friend WithEvents lblDiraNumLname As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents txtTdate As DateTimePicker
+    Friend WithEvents txtKabalaNum As TextBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents Label13 As Label
+    Friend WithEvents cmbSugTakbul As ComboBox
+    Friend WithEvents txtPerut As TextBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents cmbOfenTashlum As ComboBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents txtSchum As TextBox
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents txtPdate As DateTimePicker
+    Friend WithEvents cmbVMembers As ComboBox
+    Friend WithEvents Label22 As Label
+    Friend WithEvents pnlChecks As System.Windows.Forms.Panel
+    Friend WithEvents txtCheshbonNum As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents txtSnifNum As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents txtBankNum As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents txtCheckNum As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents lblSamen As System.Windows.Forms.Label
+End Class
