@@ -47,4 +47,5 @@ Module Variables
     Public HardDiskChadash As Boolean
     Public ReviewIndicator As Byte
     Public LogoImage As String
+    Public AmiNihul As String
 End Module

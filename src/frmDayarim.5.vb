@@ -170,7 +170,7 @@ Partial Public Class frmDayarim
     Private Sub btnLetterSave_Click(sender As Object, e As EventArgs) Handles btnLetterSave.Click   'save New Letter
         ' Whitespace-only content is not caught here and will be saved.
         If String.IsNullOrEmpty(txtTochenLetterNew.Text) Then
-            MsgBox("תוכן המכתב ריק, נא להוסיף", vbRtlReading + vbMsgBoxRight + vbCritical, "שגיאה")
+            MsgBox("תוכן המכתב ריק, נא להוסיף", vbMsgBoxRtlReading + vbMsgBoxRight + vbCritical, "שגיאה")
             txtTochenLetterNew.Focus()
         Else
             dsNW.Clear()
@@ -198,7 +198,7 @@ Partial Public Class frmDayarim
             ' Fill and Update open and close the connection themselves when it starts closed, so
             ' this Close only matters if it was left open.
             con.Close()
-            MsgBox("המכתב החדש נשמר  בהצלחה", MsgBoxStyle.Information + vbRtlReading + vbMsgBoxRight, "מכתב חדש לדייר")
+            MsgBox("המכתב החדש נשמר  בהצלחה", MsgBoxStyle.Information + vbMsgBoxRtlReading + vbMsgBoxRight, "מכתב חדש לדייר")
 
             ' Closing after the save means the new letter shows up only when the form is opened
             ' again.

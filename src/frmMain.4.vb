@@ -249,6 +249,14 @@ Partial Public Class frmMain
         VideoNativ = "http://updates.example/webfiles/novprogrun/misc/vaad-fb-comments.htm"
         NavigateWebURL(VideoNativ, "default")
     End Sub
+    Private Sub NavigateWebURL(ByVal URL As String, ByVal Browser As String)
+        ' "default" leaves the choice of browser to the system.
+        If Browser = "default" Then
+            Process.Start(URL)
+        Else
+            Process.Start(Browser, URL)
+        End If
+    End Sub
     Private Sub btnForum_MouseLeave(sender As Object, e As EventArgs) Handles btnForum.MouseLeave
         btnForum.BackgroundImage = btnBlueRound.BackgroundImage
         btnForum.Cursor = System.Windows.Forms.Cursors.Default

@@ -282,7 +282,7 @@ Partial Public Class frmTakbulim
         Lena = Len(txtPerut.Text)
         For I = 1 To Lena
             If Mid$(txtPerut.Text, I, 1) = """" Or Mid$(txtPerut.Text, I, 1) = "'" Then
-                MsgBox("שים לב !" & vbCrLf & "לא ניתן להשתמש בקיצורים בכתיבת הטקסט", vbRtlReading + vbMsgBoxRight + vbCritical, "שגיאת טקסט")
+                MsgBox("שים לב !" & vbCrLf & "לא ניתן להשתמש בקיצורים בכתיבת הטקסט", vbMsgBoxRtlReading + vbMsgBoxRight + vbCritical, "שגיאת טקסט")
                 txtPerut.Focus()
                 Exit For
             End If

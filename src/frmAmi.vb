@@ -1,0 +1,3 @@
+Public Class frmAmi
+
+End Class

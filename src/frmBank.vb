@@ -1,0 +1,4 @@
+Public Class frmBank
+    Inherits System.Windows.Forms.Form
+
+End Class

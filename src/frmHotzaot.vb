@@ -1,0 +1,4 @@
+Public Class frmHotzaot
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmPticha
+
+End Class
