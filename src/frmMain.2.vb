@@ -4,7 +4,7 @@ Imports System.IO
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents wbrCalranix As System.Windows.Forms.WebBrowser
+    Friend WithEvents wbrCalranix As New System.Windows.Forms.WebBrowser
 
 #Region " Method Master "
 

@@ -49,6 +49,10 @@ Public Class frmSismatKnisa
             da = New OleDbDataAdapter(sql, con)
             da.Fill(ds, "Sisma")
             MaxRows = ds.Tables("Sisma").Rows.Count
+            If MaxRows = 0 Then
+                TzorUserFirstTime()
+                da.Fill(ds, "Sisma")
+            End If
             Variables.NihulModoulType = ds.Tables("Sisma").Rows(0).Item("ModoulType")
             Variables.NihulRegStartDate = ds.Tables("Sisma").Rows(0).Item("RegStartDate")
             Variables.NihulRegEndDate = ds.Tables("Sisma").Rows(0).Item("RegEndDate")
@@ -60,6 +64,8 @@ Public Class frmSismatKnisa
 
             '------------------------------------
             Call SochenDetails()
+            If MaxRows > 0 Then CheckPritza()
+            Call DemoAction()
 
         Catch ex As Exception
             MsgBox(DbKoev, MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight, "שגיאת התחברות למסד הנתונים")
