@@ -349,7 +349,6 @@ Partial Class frmNeches
         Me.FlowLayoutPanel1.Controls.Add(Me.btnDelete)
         Me.FlowLayoutPanel1.Controls.Add(Me.btnVideo)
         Me.FlowLayoutPanel1.Controls.Add(Me.btnBitul)
-        Me.FlowLayoutPanel1.Enabled = False
         Me.FlowLayoutPanel1.Location = New System.Drawing.Point(9, 497)
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
         Me.FlowLayoutPanel1.Size = New System.Drawing.Size(319, 68)

@@ -380,6 +380,7 @@ Namespace Global.System.Data.OleDb
                 i += 1
             End While
             Dim strSqlite As String = Regex.Replace(sb.ToString(), "\bDISTINCTROW\b", "", RegexOptions.IgnoreCase)
+            strSqlite = Regex.Replace(strSqlite, "\bLen\s*\(", "length(", RegexOptions.IgnoreCase)
             strSqlite = Regex.Replace(strSqlite, "\bCOUNTER\s+PRIMARY\s+KEY\b", "INTEGER PRIMARY KEY AUTOINCREMENT", RegexOptions.IgnoreCase)
             ' DatePart('yyyy', x) becomes the year of x as a number, and so for 'm' and 'd'.
             Dim mtc As Match = Regex.Match(strSqlite, "\bDatePart\s*\(\s*'(yyyy|m|d)'\s*,", RegexOptions.IgnoreCase)
