@@ -1,0 +1,65 @@
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+' What the tests share: a new database beside the program, SQL straight into it (the program's own
+' OleDb names are taken by the stand-in, so the tests talk to SQLite), and the message boxes and
+' dialogs that a job shows, answered and closed while it runs.
+Public Module TestKli
+
+    Public ReadOnly NativDb As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "NovDb.mdb")
+
+    ''' <summary>A new database as the installer leaves it: the tables of NovDb.sql and the agent's row.</summary>
+    Public Sub BsisNetunimChadash()
+        IO.File.Delete(NativDb)
+        Sql(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "NovDb.sql")))
+    End Sub
+
+    ''' <summary>Runs SQL on the database with @p0, @p1... bound to the values; dates as the stand-in keeps them.</summary>
+    Public Function Sql(ByVal strSql As String, ParamArray values() As Object) As DataTable
+        Using con As New SqliteConnection("Data Source=" & NativDb & ";Version=3")
+            con.Open()
+            Using cmd As New SqliteCommand(strSql, con)
+                For i As Integer = 0 To values.Length - 1
+                    Dim v As Object = values(i)
+                    If TypeOf v Is Date Then v = CDate(v).ToString("yyyy-MM-dd HH:mm:ss")
+                    cmd.Parameters.AddWithValue("@p" & i, v)
+                Next
+                Dim dt As New DataTable
+                Using rdr = cmd.ExecuteReader()
+                    dt.Load(rdr)
+                End Using
+                Return dt
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Runs a job; each message box it shows is answered with tshuva and each dialog it opens is
+    ''' closed. Returns the boxes' texts and the dialogs' names, in the order they came.
+    ''' </summary>
+    Public Function HafelVeSgor(ByVal peula As Action, Optional ByVal tshuva As DialogResult = DialogResult.OK) As List(Of String)
+        Dim lstNirim As New List(Of String)
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                     If Not f.Modal OrElse f.DialogResult <> DialogResult.None Then Continue For
+                                     Dim fldText As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                     lstNirim.Add(If(fldText Is Nothing, f.Name, CStr(fldText.GetValue(f))))
+                                     f.DialogResult = If(fldText Is Nothing, DialogResult.Cancel, tshuva)
+                                 Next
+                             End Sub
+        tmr.Start()
+        Try
+            peula()
+        Finally
+            tmr.Dispose()
+        End Try
+        Return lstNirim
+    End Function
+
+    ''' <summary>Calls a form's own Private handler or method by name.</summary>
+    Public Function Kra(ByVal obj As Object, ByVal strShem As String, ParamArray args() As Object) As Object
+        Return obj.GetType().GetMethod(strShem, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(obj, args)
+    End Function
+
+End Module
