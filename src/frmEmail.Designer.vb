@@ -100,7 +100,6 @@ Partial Class frmEmail
         Me.btnSend.BackColor = System.Drawing.Color.Transparent
         Me.btnSend.BackgroundImage = My.Resources.Resources.button_blank_blue_01
         Me.btnSend.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.btnSend.Enabled = False
         Me.btnSend.FlatAppearance.BorderSize = 0
         Me.btnSend.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Transparent
         Me.btnSend.FlatStyle = System.Windows.Forms.FlatStyle.Flat

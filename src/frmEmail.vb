@@ -47,7 +47,7 @@ Public Class frmEmail
         Cursor.Current = Cursors.WaitCursor
         Dim mail As New MailMessage()
 
-        Dim newSmtpClient As New SmtpClient("smtp.gmail.com")
+        Dim newSmtpClient As New SmtpClient(My.Settings.SmtpHost)
         ' The user types only the name part, and Label2 shows the fixed domain. The full address
         ' serves as both the sender and the SMTP login.
         Dim FromEmailId As String = txtSenderEmail.Text & "@gmail.com"
@@ -85,9 +85,8 @@ Public Class frmEmail
         Try
             newSmtpClient.EnableSsl = True
             newSmtpClient.Credentials = New System.Net.NetworkCredential(FromEmailId, txtSismaEmail.Text)
-            ' With EnableSsl on port 587 the client starts TLS after connecting. The string
-            ' converts to Integer implicitly.
-            newSmtpClient.Port = "587"
+            ' With EnableSsl on port 587 the client starts TLS after connecting.
+            newSmtpClient.Port = My.Settings.SmtpPort
             newSmtpClient.Send(mail)
             Cursor.Current = Cursors.Default
 

@@ -268,7 +268,7 @@ Public Class frmNeches
     Private Sub ShlachHarshamaChadashaDalraTo()
 
         Dim msg As New System.Net.Mail.MailMessage()
-        Dim client As New System.Net.Mail.SmtpClient("smtp.gmail.com")
+        Dim client As New System.Net.Mail.SmtpClient(My.Settings.SmtpHost)
         Try
             Dim USe As String = "sender@mailbox.example"
             msg.Subject = "הפעלת תוכנה חדשה " & HarshamaFullAddress
@@ -279,7 +279,7 @@ Public Class frmNeches
             ' only TLS mode it offers.
             client.EnableSsl = True
             client.Credentials = New Net.NetworkCredential(USe, "YOUR_SMTP_PASSWORD")
-            client.Port = CInt("587")
+            client.Port = My.Settings.SmtpPort
             client.Send(msg)
         Catch ex As Exception
             Dim Hodaa As String = ""
