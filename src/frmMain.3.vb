@@ -27,6 +27,14 @@ Partial Public Class frmMain
         btnDayarNew.Cursor = Cursors.Hand
     End Sub
 
+    Private Sub btnDayarNew_Click(sender As System.Object, e As System.EventArgs) Handles btnDayarNew.Click
+        DayarimPeulaIndicator = 2
+        VideoNativ = "http://guides.example/webfiles/novprogrun/videosguide/dayarim/dayarnew.htm"
+        frmVideo.lblPeula.Text = "סרטון הדרכה להוספת דייר חדש"
+        frmDayarim.ShowDialog()
+
+    End Sub
+
     Private Sub btnDayarimList_Click(sender As System.Object, e As System.EventArgs) Handles btnDayarimList.Click
         ' The residents form reads DayarimPeulaIndicator when it opens to decide which action to
         ' show, so it must be set before ShowDialog. The values used here are 1 for the list, 3
@@ -124,6 +132,29 @@ Partial Public Class frmMain
         btnDayarLetter.Cursor = Cursors.Hand
     End Sub
 
+
+    Private Sub btnDayarim_Click(sender As System.Object, e As System.EventArgs) Handles btnDayarim.Click
+        'Disable side spanning of main table
+        MoneClicks = MoneClicks + 1
+        If MoneClicks = 3 Then MasachRashi()
+        'to dont make open 2 children group
+        HaserGroupim()
+        tlpDayarim.Visible = True
+        tlpMain.SetRow(tlpDayarim, 2)
+        tlpMain.SetRowSpan(tlpDayarim, 1)
+        tlpMain.SetRow(wbrInternet, 3)
+        tlpMain.SetRowSpan(wbrInternet, 9)
+    End Sub
+
+    Private Sub btnDayarim_MouseLeave(sender As Object, e As EventArgs) Handles btnDayarim.MouseLeave
+        btnDayarim.BackgroundImage = btnBlueSqr.BackgroundImage
+        btnDayarim.Cursor = Cursors.Default
+    End Sub
+
+    Private Sub btnDayarim_MouseMove(sender As Object, e As MouseEventArgs) Handles btnDayarim.MouseMove
+        btnDayarim.BackgroundImage = btnGreenSqr.BackgroundImage
+        btnDayarim.Cursor = Cursors.Hand
+    End Sub
 
     Private Sub btnTakbulim_Click(sender As System.Object, e As System.EventArgs) Handles btnTakbulim.Click
         'Disable side spanning of main table

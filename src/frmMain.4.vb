@@ -251,11 +251,17 @@ Partial Public Class frmMain
     End Sub
     Private Sub NavigateWebURL(ByVal URL As String, ByVal Browser As String)
         ' "default" leaves the choice of browser to the system.
-        If Browser = "default" Then
-            Process.Start(URL)
-        Else
-            Process.Start(Browser, URL)
-        End If
+        Try
+            If Browser = "default" Then
+                Process.Start(URL)
+            Else
+                Process.Start(Browser, URL)
+            End If
+        Catch ex As Exception
+            ' No browser to hand it to: the program's own window shows the page.
+            VideoNativ = URL
+            frmVideo.ShowDialog()
+        End Try
     End Sub
     Private Sub btnForum_MouseLeave(sender As Object, e As EventArgs) Handles btnForum.MouseLeave
         btnForum.BackgroundImage = btnBlueRound.BackgroundImage

@@ -22,4 +22,36 @@ Public Class KnisaTests
         My.Forms.frmMain.Hide()
     End Sub
 
+    <Fact>
+    Public Sub DayarChadashPotechMatzav2()
+        BsisNetunimChadash()
+        Sql("INSERT INTO tblNeches (Address,City,Zip,VaadEmail) VALUES ('הרצל 1','חיפה','00000','x')")
+        Variables.NechesIdChoose = 1
+        Dim lstNirim = HafelVeSgor(Sub() Kra(My.Forms.frmMain, "btnDayarNew_Click", Nothing, EventArgs.Empty))
+        Assert.Equal({"frmDayarim"}, lstNirim)
+        Assert.Equal(2, Variables.DayarimPeulaIndicator)
+    End Sub
+
+    <Fact>
+    Public Sub VideoVeDafeiInternet()
+        ' A guide opens frmVideo with the caller's title and address.
+        Dim lstNirim = HafelVeSgor(Sub() Kra(My.Forms.frmMain, "btnShonotWebSite_Click", Nothing, EventArgs.Empty))
+        Assert.Equal({"frmVideo"}, lstNirim)
+        Assert.Equal("מה חדש", My.Forms.frmVideo.Text)
+        Assert.Equal("http://updates.example/shonot/shidrug/", Variables.VideoNativ)
+
+        ' NavigateWebURL hands the address to the browser it names.
+        Dim strDafdefan As String = IO.Path.GetTempFileName()
+        Dim strKtovet As String = strDafdefan & ".url"
+        IO.File.WriteAllText(strDafdefan, "#!/bin/sh" & vbLf & "echo ""$1"" > " & strKtovet & vbLf)
+        Process.Start("chmod", "+x " & strDafdefan).WaitForExit()
+        Kra(My.Forms.frmMain, "NavigateWebURL", "http://updates.example/forum.htm", strDafdefan)
+        Dim intNisayon As Integer = 0
+        While Not IO.File.Exists(strKtovet) AndAlso intNisayon < 50
+            Threading.Thread.Sleep(100)
+            intNisayon += 1
+        End While
+        Assert.Equal("http://updates.example/forum.htm", IO.File.ReadAllText(strKtovet).Trim())
+    End Sub
+
 End Class
