@@ -65,7 +65,7 @@ CREATE TABLE tblSugHotzaa (
 CREATE TABLE tblVcheshbon (
     VcheshbonId INTEGER PRIMARY KEY AUTOINCREMENT,
     NechesId INT,
-    ItratPticha MONEY,
+    ItratPticha DOUBLE,
     PtichaDate DATETIME,
     BankNum TEXT,
     SnifNum TEXT,
@@ -86,7 +86,7 @@ CREATE TABLE tblTakbulim (
     Pdate DATETIME,
     VaadMember TEXT,
     KabalaNum INT,
-    Schum MONEY,
+    Schum DOUBLE,
     Nifra BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0
 );
 CREATE TABLE tblHotzaot (
@@ -103,14 +103,14 @@ CREATE TABLE tblHotzaot (
     Pdate DATETIME,
     Sapak TEXT,
     Kabala TEXT,
-    Schum MONEY
+    Schum DOUBLE
 );
 CREATE TABLE tblGviya (
     GviyaId INTEGER PRIMARY KEY AUTOINCREMENT,
     NechesId INT,
     DiraNum INT,
     Shana INT,
-    SchumShnati MONEY,
+    SchumShnati DOUBLE,
     Jan01 BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Feb02 BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Mar03 BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
@@ -123,7 +123,7 @@ CREATE TABLE tblGviya (
     Oct10 BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Nov11 BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     Dec12 BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
-    ChyuvItra MONEY DEFAULT 0
+    ChyuvItra DOUBLE DEFAULT 0
 );
 CREATE TABLE tblBankSikum (
     BankSikumId INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -139,9 +139,9 @@ CREATE TABLE tblBankSikum (
     SnifNum TEXT,
     CheshbonNum TEXT,
     Nifra BOOLEAN NOT NULL ON CONFLICT REPLACE DEFAULT 0,
-    Debit MONEY,
-    Credit MONEY,
-    Balanace MONEY
+    Debit DOUBLE,
+    Credit DOUBLE,
+    Balanace DOUBLE
 );
 CREATE TABLE tblAsefa (
     AsefaId INTEGER PRIMARY KEY AUTOINCREMENT,
