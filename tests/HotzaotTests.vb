@@ -1,127 +1,106 @@
-' The expenses form (frmHotzaot) in its four modes, through its own buttons, on a property of its
-' own. Every message box or report window that a click opens is answered (Yes / OK) or closed by
-' a timer, and its caption is kept so the test can see which one came.
-Imports System.Windows.Forms
-Imports VaadBait
-Imports Xunit
-
+' The expenses form (frmHotzaot) in the four modes that frmMain opens it in, through its buttons.
 Public Class HotzaotTests
-    Const Neches As Long = 905
-    Dim Kotrot As New List(Of String)
-    Dim ShurotBaDoch As Integer = -1
-    Dim ParameterimBaDoch As New List(Of String)
 
     Private Function Patach(ByVal mode As Byte) As frmHotzaot
-        Variables.NechesIdChoose = Neches
+        Variables.NechesIdChoose = 1
         Variables.HotzaotPeulaIndicator = mode
-        Dim f As New frmHotzaot
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
-
-    Private Function Sade(ByVal f As Form, ByVal name As String) As Object
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
-    ''' <summary>Clicks the button, answering whatever box it opens.</summary>
-    Private Sub Lachatz(ByVal f As Form, ByVal name As String)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms
-                                   If d Is f OrElse Not d.Modal Then Continue For
-                                   Kotrot.Add(d.Text)
-                                   If TypeOf d Is frmReview Then
-                                       Dim rpv = CType(d, frmReview).rpvHotzaot
-                                       If rpv.Visible Then ShurotBaDoch = CType(rpv.LocalReport.DataSources(0).Value, DataTable).Rows.Count
-                                       ParameterimBaDoch.AddRange(rpv.LocalReport.Parameters.Select(Function(p) p.Name))
-                                       d.Close()
-                                   Else
-                                       d.DialogResult = If(Kotrot.Last = "מחיקה", DialogResult.Yes, DialogResult.OK)
-                                   End If
-                                   Exit For
-                               Next
-                           End Sub
-        t.Start()
-        CType(Sade(f, name), Button).PerformClick()
-        t.Stop()
-    End Sub
-
-    Private Function Shurot(ByVal f As Form) As List(Of DataGridViewRow)
-        Return CType(Sade(f, "dtgHotzaot"), DataGridView).Rows.Cast(Of DataGridViewRow).ToList()
-    End Function
-
-    Private Function Shura(ByVal f As Form, ByVal perut As String) As DataGridViewRow
-        Return Shurot(f).FirstOrDefault(Function(r) CStr(r.Cells("Perut").Value) = perut)
+        Dim frm As New frmHotzaot
+        frm.Show()
+        Return frm
     End Function
 
     Private Sub Hosef(ByVal perut As String, ByVal schum As String)
-        Dim f = Patach(1)
-        Sade(f, "txtPerut").Text = perut
-        Sade(f, "txtSchum").Text = schum
-        Lachatz(f, "btnSave")
-        f.Close()
+        Using frm = Patach(1)
+            frm.txtPerut.Text = perut
+            frm.txtSchum.Text = schum
+            HafelVeSgor(Sub() frm.btnSave.PerformClick())
+        End Using
+    End Sub
+
+    Private Function Hotzaot() As DataTable
+        Return Sql("SELECT Perut,Schum,SugHotzaa,Pdate FROM tblHotzaot WHERE NechesId = 1 ORDER BY HotzaaId")
+    End Function
+
+    <Fact>
+    Public Sub HosafatHotzaa()
+        BsisNetunimChadash()
+        Sql("INSERT INTO tblSugHotzaa (NechesId,SugHotzaa) VALUES (1,'שונות'),(1,'ניקיון')")
+        Variables.Matzav = 0
+        Using frm = Patach(1)
+            frm.cmbSugHotzaa.Text = "ניקיון"
+            frm.txtPerut.Text = "חדר מדרגות"
+            frm.txtSchum.Text = "150"
+            Assert.Equal({"הוספת ההוצאה החדשה בוצעה בהצלחה"}, HafelVeSgor(Sub() frm.btnSave.PerformClick()))
+            Assert.Equal(1, frm.dtgHotzaot.Rows.Count)
+            Assert.Equal("150.00", frm.lblSachSchum.Text)
+        End Using
+        Dim dr = Hotzaot().Rows(0)
+        Assert.Equal("חדר מדרגות", dr("Perut"))
+        Assert.Equal("ניקיון", dr("SugHotzaa"))
+        Assert.Equal(150.0, CDbl(dr("Schum")))
+        Assert.Equal(Today, CDate(dr("Pdate")))
+    End Sub
+
+    ' An empty amount is refused with frmTakbulim's message; an expired licence leaves no save button.
+    <Fact>
+    Public Sub HosafaNidchet()
+        BsisNetunimChadash()
+        Variables.Matzav = 0
+        Using frm = Patach(1)
+            frm.txtSchum.Text = ""
+            Assert.Equal({"לא הוגדר סכום לפעולה זו"}, HafelVeSgor(Sub() frm.btnSave.PerformClick()))
+        End Using
+        Assert.Equal(0, Hotzaot().Rows.Count)
+        Variables.Matzav = 1
+        Using frm = Patach(1)
+            Assert.False(frm.btnSave.Visible)
+        End Using
+        Variables.Matzav = 0
     End Sub
 
     <Fact>
-    Public Sub HosafaNishmeretVeNirietBaReshima()
-        Dim f = Patach(1)
-        Dim lifney = Shurot(f).Count
-        Sade(f, "txtPerut").Text = "חשמל חדר מדרגות"
-        Sade(f, "txtSchum").Text = "150"
-        Lachatz(f, "btnSave")
-        Assert.Equal(lifney + 1, Shurot(f).Count)
-        Assert.Equal(150.0, CDbl(Shura(f, "חשמל חדר מדרגות").Cells("Schum").Value))
-        Assert.Equal("הוצאה חדשה", Kotrot.Single())
-        f.Close()
-    End Sub
-
-    <Fact>
-    Public Sub HosafaBliSchumNidcheit()
-        Dim f = Patach(1)
-        Dim lifney = Shurot(f).Count
-        Sade(f, "txtPerut").Text = "בלי סכום"
-        Sade(f, "txtSchum").Text = ""
-        Lachatz(f, "btnSave")
-        Assert.Equal("סכום שגוי", Kotrot.Single())
-        Assert.Equal(lifney, Shurot(f).Count)
-        Assert.Null(Shura(f, "בלי סכום"))
-        f.Close()
-    End Sub
-
-    <Fact>
-    Public Sub IdkunMeshaneSchum()
+    Public Sub IdkunHotzaa()
+        BsisNetunimChadash()
         Hosef("גינון", "300")
-        Dim f = Patach(2)
-        Dim g = CType(Sade(f, "dtgHotzaot"), DataGridView)
-        g.CurrentCell = Shura(f, "גינון").Cells("Perut")
-        Assert.Equal("300", Sade(f, "txtSchum").Text)
-        Sade(f, "txtSchum").Text = "275"
-        Lachatz(f, "btnUpdate")
-        Assert.Equal(275.0, CDbl(Shura(f, "גינון").Cells("Schum").Value))
-        f.Close()
+        Using frm = Patach(2)
+            frm.dtgHotzaot.CurrentCell = frm.dtgHotzaot.Rows(0).Cells(5)
+            Assert.Equal("גינון", frm.txtPerut.Text)
+            frm.txtSchum.Text = "275"
+            Assert.Equal({"פרטי ההוצאה עודכנו בהצלחה"}, HafelVeSgor(Sub() frm.btnUpdate.PerformClick()))
+            Assert.Equal("275.00", frm.lblSachSchum.Text)
+        End Using
+        Assert.Equal(275.0, CDbl(Hotzaot().Rows(0)("Schum")))
     End Sub
 
     <Fact>
-    Public Sub MechikaMesiraAtHahotzaa()
+    Public Sub MechikatHotzaa()
+        BsisNetunimChadash()
         Hosef("מעלית", "80")
-        Dim f = Patach(3)
-        Dim g = CType(Sade(f, "dtgHotzaot"), DataGridView)
-        g.CurrentCell = Shura(f, "מעלית").Cells("Perut")
-        Lachatz(f, "btnDelete")
-        Assert.Contains("מחיקה", Kotrot)
-        Assert.Null(Shura(f, "מעלית"))
-        f.Close()
+        Hosef("חשמל", "40")
+        Using frm = Patach(3)
+            frm.dtgHotzaot.CurrentCell = frm.dtgHotzaot.Rows(0).Cells(5)
+            Dim lstNirim = HafelVeSgor(Sub() frm.btnDelete.PerformClick(), DialogResult.Yes)
+            Assert.Equal("המחיקה בוצעה בהצלחה", lstNirim.Last)
+            Assert.Equal(1, frm.dtgHotzaot.Rows.Count)
+        End Using
+        Assert.Equal("חשמל", Hotzaot().Rows.Cast(Of DataRow).Single()("Perut"))
     End Sub
 
     <Fact>
-    Public Sub ReshimaMudpesetLeDoch4()
-        Hosef("ניקיון", "120")
-        Dim f = Patach(4)
-        Lachatz(f, "btnPrintHotzaotList")
-        Assert.Equal(4, Variables.ReviewIndicator)
-        Assert.Equal(Shurot(f).Count, ShurotBaDoch)
-        Assert.Subset(New HashSet(Of String)(ParameterimBaDoch), New HashSet(Of String)({"Address", "City", "PrintDate", "Logo"}))
-        f.Close()
+    Public Sub ReshimatHotzaotMudpeset()
+        BsisNetunimChadash()
+        Hosef("מעלית", "80")
+        Hosef("חשמל", "40.5")
+        Using frm = Patach(4)
+            Assert.Equal("2", frm.lblCount.Text)
+            Assert.Equal("120.50", frm.lblSachSchum.Text)
+            Dim rev = My.Forms.frmReview
+            Assert.Equal({"frmReview"}, HafelVeSgor(Sub() frm.btnPrintHotzaotList.PerformClick()))
+            Assert.Equal(4, Variables.ReviewIndicator)
+            Assert.Equal(2, CType(rev.rpvHotzaot.LocalReport.DataSources(0).Value, DataTable).Rows.Count)
+            Dim lstShemot = rev.rpvHotzaot.LocalReport.Parameters.Select(Function(p) p.Name)
+            Assert.Subset(New HashSet(Of String)(lstShemot), New HashSet(Of String)({"Address", "City", "PrintDate", "Logo"}))
+        End Using
     End Sub
+
 End Class
