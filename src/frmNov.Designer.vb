@@ -115,7 +115,6 @@ Partial Class frmNov
         '
         'btnShidrug
         '
-        Me.btnShidrug.Enabled = False
         Me.btnShidrug.Location = New System.Drawing.Point(336, 509)
         Me.btnShidrug.Name = "btnShidrug"
         Me.btnShidrug.Size = New System.Drawing.Size(213, 54)
@@ -125,7 +124,6 @@ Partial Class frmNov
         '
         'btnHafaala
         '
-        Me.btnHafaala.Enabled = False
         Me.btnHafaala.Location = New System.Drawing.Point(659, 165)
         Me.btnHafaala.Name = "btnHafaala"
         Me.btnHafaala.Size = New System.Drawing.Size(213, 54)
@@ -240,7 +238,6 @@ Partial Class frmNov
         '
         'btnReshset
         '
-        Me.btnReshset.Enabled = False
         Me.btnReshset.Location = New System.Drawing.Point(659, 250)
         Me.btnReshset.Name = "btnReshset"
         Me.btnReshset.Size = New System.Drawing.Size(213, 54)
@@ -279,7 +276,6 @@ Partial Class frmNov
         '
         'btnHdSnNew
         '
-        Me.btnHdSnNew.Enabled = False
         Me.btnHdSnNew.Location = New System.Drawing.Point(659, 335)
         Me.btnHdSnNew.Name = "btnHdSnNew"
         Me.btnHdSnNew.Size = New System.Drawing.Size(213, 54)
@@ -415,7 +411,6 @@ Partial Class frmNov
         '
         'btnHosafatNechesNumbers
         '
-        Me.btnHosafatNechesNumbers.Enabled = False
         Me.btnHosafatNechesNumbers.Location = New System.Drawing.Point(659, 420)
         Me.btnHosafatNechesNumbers.Name = "btnHosafatNechesNumbers"
         Me.btnHosafatNechesNumbers.Size = New System.Drawing.Size(213, 54)

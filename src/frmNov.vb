@@ -898,6 +898,7 @@ Public Class frmNov
             btnHdSnHafel.Enabled = False
             MsgBox("פעולה זו לא ניתנת לביצוע", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "הפעלת רשיון חדש")
             Me.Close()
+            Exit Sub
         End If
 
         'KraHdSnAmi and Tanaim
