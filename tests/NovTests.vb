@@ -46,7 +46,7 @@ Public Class NovTests
         Dim lngNeches As Long = dtNeches.Rows(0)("NechesId")
         Assert.Equal({lngNeches, "הרצל 5", "חיפה", "33000"}, dtNeches.Rows(0).ItemArray)
         Assert.Equal(lngNeches, Variables.NechesIdChoose)
-        Assert.Equal({150D, New Date(2019, 1, 1)}, Sql("SELECT ItratPticha,PtichaDate FROM tblVcheshbon WHERE NechesId=@p0", lngNeches).Rows(0).ItemArray)
+        Assert.Equal({150.0, New Date(2019, 1, 1)}, Sql("SELECT ItratPticha,PtichaDate FROM tblVcheshbon WHERE NechesId=@p0", lngNeches).Rows(0).ItemArray)
         Dim dtDayarim = Sql("SELECT DayarId,DiraNum,Lname,Tel,Pel,Avoda FROM tblDayarim WHERE NechesId=@p0 ORDER BY DiraNum", lngNeches)
         Assert.Equal({1, "כהן", "04-1", "050-1", "04-2"}, dtDayarim.Rows(0).ItemArray.Skip(1))
         Assert.Equal({2, "לוי", "04-3", "050-2", "04-4"}, dtDayarim.Rows(1).ItemArray.Skip(1))
