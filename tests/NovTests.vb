@@ -55,14 +55,14 @@ Public Class NovTests
         Assert.Equal(2, Sql("SELECT SugTakbul FROM tblSugTakbul WHERE NechesId=@p0", lngNeches).Rows.Count)
         ' Each payment goes to its tenant's new DayarId, by the apartment number.
         Dim dtTakbulim = Sql("SELECT DayarId,Perut,VaadMember,KabalaNum,Schum FROM tblTakbulim WHERE NechesId=@p0 ORDER BY KabalaNum", lngNeches)
-        Assert.Equal({CInt(dtDayarim.Rows(0)("DayarId")), "ינואר", "משה", 11, 100D}, dtTakbulim.Rows(0).ItemArray)
+        Assert.Equal({CInt(dtDayarim.Rows(0)("DayarId")), "ינואר", "משה", 11, 100.0}, dtTakbulim.Rows(0).ItemArray)
         Assert.Equal(CInt(dtDayarim.Rows(1)("DayarId")), dtTakbulim.Rows(1)("DayarId"))
         ' A year paid in full has all its months marked; one paid in part has none.
         Dim dtGviya = Sql("SELECT DiraNum,Shana,SchumShnati,Jan01,Dec12 FROM tblGviya WHERE NechesId=@p0 ORDER BY DiraNum", lngNeches)
-        Assert.Equal({1, 2020, 100D, True, True}, dtGviya.Rows(0).ItemArray)
-        Assert.Equal({2, 2020, 600D, False, False}, dtGviya.Rows(1).ItemArray)
+        Assert.Equal({1, 2020, 100.0, True, True}, dtGviya.Rows(0).ItemArray)
+        Assert.Equal({2, 2020, 600.0, False, False}, dtGviya.Rows(1).ItemArray)
         Assert.Equal(1, Sql("SELECT SugHotzaa FROM tblSugHotzaa WHERE NechesId=@p0", lngNeches).Rows.Count)
-        Assert.Equal({"לובי", 20D}, Sql("SELECT Perut,Schum FROM tblHotzaot WHERE NechesId=@p0 ORDER BY Hdate", lngNeches).Rows(1).ItemArray)
+        Assert.Equal({"לובי", 20.0}, Sql("SELECT Perut,Schum FROM tblHotzaot WHERE NechesId=@p0 ORDER BY Hdate", lngNeches).Rows(1).ItemArray)
         IO.File.Delete(strYashan)
     End Sub
 
