@@ -2,7 +2,7 @@
 ' that .ci/test makes and trusts), the saved password, and the refusal of an empty address.
 Public Class EmailTests
 
-    Private Shared ReadOnly Nativ As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "x").TrimEnd("x"c)
+    Private Shared ReadOnly Nativ As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/"
 
     <Fact>
     Public Sub MichtavLeDayarimNishlachVeHasismaNishmeret()
