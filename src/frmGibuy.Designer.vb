@@ -119,7 +119,6 @@ Partial Class frmGibuy
         '
         'btnDirectoryChoose
         '
-        Me.btnDirectoryChoose.Enabled = False
         Me.btnDirectoryChoose.Location = New System.Drawing.Point(299, 136)
         Me.btnDirectoryChoose.Name = "btnDirectoryChoose"
         Me.btnDirectoryChoose.Size = New System.Drawing.Size(293, 28)

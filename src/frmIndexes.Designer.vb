@@ -108,7 +108,6 @@ Partial Class frmIndexes
         Me.grpVaadMembers.Controls.Add(Me.btnVMAddNew)
         Me.grpVaadMembers.Controls.Add(Me.txtShemChaverVaad)
         Me.grpVaadMembers.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.grpVaadMembers.Enabled = False
         Me.grpVaadMembers.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
         Me.grpVaadMembers.Location = New System.Drawing.Point(582, 3)
         Me.grpVaadMembers.Name = "grpVaadMembers"
@@ -183,7 +182,6 @@ Partial Class frmIndexes
         Me.grpHotzaot.Controls.Add(Me.btnSugHotzaaAddNew)
         Me.grpHotzaot.Controls.Add(Me.txtSugHotzaa)
         Me.grpHotzaot.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.grpHotzaot.Enabled = False
         Me.grpHotzaot.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
         Me.grpHotzaot.Location = New System.Drawing.Point(293, 3)
         Me.grpHotzaot.Name = "grpHotzaot"
@@ -282,7 +280,6 @@ Partial Class frmIndexes
         Me.grpTakbulim.Controls.Add(Me.btnSugTakbulAddNew)
         Me.grpTakbulim.Controls.Add(Me.txtSugTakbul)
         Me.grpTakbulim.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.grpTakbulim.Enabled = False
         Me.grpTakbulim.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
         Me.grpTakbulim.Location = New System.Drawing.Point(3, 3)
         Me.grpTakbulim.Name = "grpTakbulim"

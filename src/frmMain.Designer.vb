@@ -1466,7 +1466,6 @@ Partial Class frmMain
         Me.btnNeches.BackgroundImage = My.Resources.Resources.box_blue
         Me.btnNeches.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.btnNeches.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.btnNeches.Enabled = False
         Me.btnNeches.FlatAppearance.BorderSize = 0
         Me.btnNeches.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Transparent
         Me.btnNeches.FlatStyle = System.Windows.Forms.FlatStyle.Flat

@@ -406,7 +406,7 @@ Partial Class frmNeches
         Me.tlpNechasim.Name = "tlpNechasim"
         Me.tlpNechasim.RowCount = 1
         Me.tlpNechasim.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.tlpNechasim.Size = New System.Drawing.Size(69, 34)
+        Me.tlpNechasim.Size = New System.Drawing.Size(584, 414)
         Me.tlpNechasim.TabIndex = 336
         '
         'lblPaamRishona

@@ -440,6 +440,7 @@ Public Class frmNeches
             DeleteHotzaot()
             DeleteSugHotzaa()
             DeleteVcheshbon()
+            DeleteTizkorot()
             DeleteNeches()
             con.Close()
             MsgBox("המחיקה בוצעה בהצלחה", MsgBoxStyle.Information, "מחיקה")
@@ -532,6 +533,13 @@ Public Class frmNeches
         sqlDL = "DELETE FROM tblDayarim WHERE NechesId = " & NechesIdFromGrid
         daDL = New OleDb.OleDbDataAdapter(sqlDL, con)
         daDL.Fill(dsDL, "MechakDayarim")
+    End Sub
+    Private Sub DeleteTizkorot()
+        dsDL.Clear()
+        sqlDL = "DELETE FROM tblTizkoret WHERE NechesId = ?"
+        daDL = New OleDb.OleDbDataAdapter(sqlDL, con)
+        daDL.SelectCommand.Parameters.AddWithValue("@NechesId", NechesIdFromGrid)
+        daDL.Fill(dsDL, "MechakTizkorot")
     End Sub
     Private Sub DeleteNeches()
         dsDL.Clear()

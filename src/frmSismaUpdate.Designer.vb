@@ -32,7 +32,6 @@ Partial Class frmSismaUpdate
         '
         'btnSaveNewSisma
         '
-        Me.btnSaveNewSisma.Enabled = False
         Me.btnSaveNewSisma.Location = New System.Drawing.Point(57, 147)
         Me.btnSaveNewSisma.Name = "btnSaveNewSisma"
         Me.btnSaveNewSisma.Size = New System.Drawing.Size(138, 35)

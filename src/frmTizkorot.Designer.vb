@@ -44,6 +44,7 @@ Partial Class frmTizkorot
         '
         'dtgTizkoret
         '
+        Me.dtgTizkoret.AllowUserToAddRows = False
         Me.dtgTizkoret.BackgroundColor = System.Drawing.Color.White
         Me.dtgTizkoret.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.tlpMain.SetColumnSpan(Me.dtgTizkoret, 4)
@@ -178,7 +179,6 @@ Partial Class frmTizkorot
         Me.btnSaveTizkoret.BackgroundImage = Global.VaadBait.My.Resources.Resources.button_blank_blue_01
         Me.btnSaveTizkoret.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.btnSaveTizkoret.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.btnSaveTizkoret.Enabled = False
         Me.btnSaveTizkoret.FlatAppearance.BorderSize = 0
         Me.btnSaveTizkoret.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Transparent
         Me.btnSaveTizkoret.FlatStyle = System.Windows.Forms.FlatStyle.Flat

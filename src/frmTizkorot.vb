@@ -141,6 +141,20 @@ Public Class frmTizkorot
 
 
     End Sub
+    Private Sub dtgTizkoret_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtgTizkoret.KeyDown
+        ' The Delete key takes the selected rows out of the grid, and here out of the table too. A
+        ' finished Demo or Rent period allows no deleting, as it allows no saving.
+        If e.KeyCode <> Keys.Delete Then Exit Sub
+        e.Handled = (Matzav = 1 Or Matzav = 2)
+        If e.Handled Then Exit Sub
+        If con.State = ConnectionState.Closed Then con.Open()
+        For Each drTizkoret As DataGridViewRow In dtgTizkoret.SelectedRows
+            Dim cmd As New OleDbCommand("DELETE FROM tblTizkoret WHERE TizkoretId = ?", con)
+            cmd.Parameters.AddWithValue("@TizkoretId", drTizkoret.Cells(0).Value)
+            cmd.ExecuteNonQuery()
+        Next
+        con.Close()
+    End Sub
     Private Sub dtgTizkoret_CellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgTizkoret.CellEnter
         Dim chosenRow As Integer
         Dim chosenCol As Integer = 0
