@@ -206,6 +206,7 @@ Partial Public Class frmDochIncomeExpense
         LoadTakbulimList()
         HatzegSikum()
         PrepareSikumTableForPrint()
+        btnPrint.Enabled = True
     End Sub
 
     Private Sub PrepareSikumTableForPrint()

@@ -155,6 +155,7 @@ Public Class frmGviya
         ' Balances are written first so the grid loaded next shows the updated ChyuvItra.
         SikumChyuvItraLeDayarLefiShana()
         LoadGviyaShnati()
+        btnPrint.Enabled = True
         Me.Cursor = Cursors.Default
     End Sub
     ''' <summary>

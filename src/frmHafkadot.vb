@@ -219,6 +219,7 @@ Public Class frmHafkadot
         lblPeula.Text = "הפקדות (לפי תאריכי פרעון) מתאריך: " & KetzooyDate & " עד " & GamarDate
 
         con.Close()
+        btnPrint.Enabled = True
 
         Me.Cursor = Cursors.Default
     End Sub
