@@ -8,8 +8,14 @@ Public Module TestKli
 
     Public ReadOnly NativDb As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "NovDb.mdb")
 
+    ' Under Mono, disposing any WebBrowser (a form of an earlier test) turns the browser engine off
+    ' until a new one is made, and a browser made before then cannot navigate. Each test begins by
+    ' making one, kept alive for the whole run.
+    Private ReadOnly lstShomrim As New List(Of WebBrowser)
+
     ''' <summary>A new database as the installer leaves it: the tables of NovDb.sql and the agent's row.</summary>
     Public Sub BsisNetunimChadash()
+        lstShomrim.Add(New WebBrowser)
         IO.File.Delete(NativDb)
         Sql(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "NovDb.sql")))
     End Sub
