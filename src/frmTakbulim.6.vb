@@ -152,18 +152,17 @@ Partial Public Class frmTakbulim
 
     ''' <summary>
     ''' Suggests the next cheque's date a month on while keeping the day of the month. For example
-    ''' "2023/01/15" plus 30 days gives "2023/02/14", and restoring the day gives "2023/02/15".
+    ''' "15/01/2023" plus 30 days gives "14/02/2023", and restoring the day gives "15/02/2023".
     ''' </summary>
     Private Sub PdateAdkenNextCheck()
         ' Any failing step is skipped. If the restored day does not exist in the new month, such
         ' as 31 in April, the date stays at the plain 30 days later.
         On Error Resume Next
         Dim mPday As String
-        ' The day is read from characters 9 and 10 of the picker's displayed text, so this only
-        ' holds the day when the display format puts the day there.
-        mPday = Mid(txtPdate.Text, 9, 2)
+        ' The day is read from characters 1 and 2 of the picker's displayed text (dd/MM/yyyy).
+        mPday = Mid(txtPdate.Text, 1, 2)
         txtPdate.Text = DateAdd("d", 30, txtPdate.Value)
-        Mid(txtPdate.Text, 9, 2) = mPday
+        Mid(txtPdate.Text, 1, 2) = mPday
     End Sub
 
     Private Sub cmbSugTakbul_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSugTakbul.SelectedIndexChanged

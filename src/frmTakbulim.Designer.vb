@@ -214,7 +214,6 @@ Partial Class frmTakbulim
         Me.btnPrintTakbulimList.BackColor = System.Drawing.Color.Transparent
         Me.btnPrintTakbulimList.BackgroundImage = My.Resources.Resources.button_blank_blue_01
         Me.btnPrintTakbulimList.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.btnPrintTakbulimList.Enabled = False
         Me.btnPrintTakbulimList.FlatAppearance.BorderSize = 0
         Me.btnPrintTakbulimList.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Transparent
         Me.btnPrintTakbulimList.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -384,7 +383,6 @@ Partial Class frmTakbulim
         Me.btnUpdate.BackColor = System.Drawing.Color.Transparent
         Me.btnUpdate.BackgroundImage = My.Resources.Resources.button_blank_blue_01
         Me.btnUpdate.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.btnUpdate.Enabled = False
         Me.btnUpdate.FlatAppearance.BorderSize = 0
         Me.btnUpdate.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Transparent
         Me.btnUpdate.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -404,7 +402,6 @@ Partial Class frmTakbulim
         Me.btnSave.BackColor = System.Drawing.Color.Transparent
         Me.btnSave.BackgroundImage = My.Resources.Resources.button_blank_blue_01
         Me.btnSave.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.btnSave.Enabled = False
         Me.btnSave.FlatAppearance.BorderSize = 0
         Me.btnSave.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Transparent
         Me.btnSave.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -424,7 +421,6 @@ Partial Class frmTakbulim
         Me.btnDelete.BackColor = System.Drawing.Color.Transparent
         Me.btnDelete.BackgroundImage = My.Resources.Resources.button_blank_blue_01
         Me.btnDelete.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.btnDelete.Enabled = False
         Me.btnDelete.FlatAppearance.BorderSize = 0
         Me.btnDelete.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Transparent
         Me.btnDelete.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -832,6 +828,7 @@ Partial Class frmTakbulim
         '
         'dtgDayarListTakbulim
         '
+        Me.dtgDayarListTakbulim.AllowUserToAddRows = False
         Me.dtgDayarListTakbulim.BackgroundColor = System.Drawing.Color.White
         Me.dtgDayarListTakbulim.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dtgDayarListTakbulim.Dock = System.Windows.Forms.DockStyle.Fill
@@ -1498,6 +1495,7 @@ Partial Class frmTakbulim
         '
         'dtgKartisDayarimList
         '
+        Me.dtgKartisDayarimList.AllowUserToAddRows = False
         Me.dtgKartisDayarimList.BackgroundColor = System.Drawing.Color.White
         Me.dtgKartisDayarimList.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dtgKartisDayarimList.Dock = System.Windows.Forms.DockStyle.Fill
@@ -1530,11 +1528,11 @@ Partial Class frmTakbulim
         Me.tlpTakbulim.ColumnCount = 1
         Me.tlpTakbulim.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.tlpTakbulim.Controls.Add(Me.dtgTakbulim, 0, 0)
-        Me.tlpTakbulim.Location = New System.Drawing.Point(417, 75)
+        Me.tlpTakbulim.Location = New System.Drawing.Point(1, 70)
         Me.tlpTakbulim.Name = "tlpTakbulim"
         Me.tlpTakbulim.RowCount = 1
         Me.tlpTakbulim.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.tlpTakbulim.Size = New System.Drawing.Size(75, 26)
+        Me.tlpTakbulim.Size = New System.Drawing.Size(890, 426)
         Me.tlpTakbulim.TabIndex = 358
         '
         'TableLayoutPanel1
@@ -1596,12 +1594,12 @@ Partial Class frmTakbulim
         Me.tlpKartisDayar.Controls.Add(Me.dtgSugTakbul, 2, 1)
         Me.tlpKartisDayar.Controls.Add(Me.Label28, 2, 0)
         Me.tlpKartisDayar.Controls.Add(Me.TableLayoutPanel4, 1, 1)
-        Me.tlpKartisDayar.Location = New System.Drawing.Point(749, 74)
+        Me.tlpKartisDayar.Location = New System.Drawing.Point(1, 64)
         Me.tlpKartisDayar.Name = "tlpKartisDayar"
         Me.tlpKartisDayar.RowCount = 2
         Me.tlpKartisDayar.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.tlpKartisDayar.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.tlpKartisDayar.Size = New System.Drawing.Size(75, 27)
+        Me.tlpKartisDayar.Size = New System.Drawing.Size(890, 110)
         Me.tlpKartisDayar.TabIndex = 361
         '
         'TableLayoutPanel4
@@ -1655,12 +1653,12 @@ Partial Class frmTakbulim
         Me.tlpTakbulNew.Controls.Add(Me.dtgDayarListTakbulim, 0, 1)
         Me.tlpTakbulNew.Controls.Add(Me.lblDiraNumLname, 1, 0)
         Me.tlpTakbulNew.Controls.Add(Me.TableLayoutPanel5, 1, 1)
-        Me.tlpTakbulNew.Location = New System.Drawing.Point(584, 77)
+        Me.tlpTakbulNew.Location = New System.Drawing.Point(1, 64)
         Me.tlpTakbulNew.Name = "tlpTakbulNew"
         Me.tlpTakbulNew.RowCount = 2
         Me.tlpTakbulNew.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.tlpTakbulNew.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.tlpTakbulNew.Size = New System.Drawing.Size(70, 24)
+        Me.tlpTakbulNew.Size = New System.Drawing.Size(890, 110)
         Me.tlpTakbulNew.TabIndex = 362
         '
         'TableLayoutPanel5
@@ -1728,12 +1726,12 @@ Partial Class frmTakbulim
         Me.tlpShnati.Controls.Add(Me.lblChyuvShulam, 2, 1)
         Me.tlpShnati.Controls.Add(Me.Label36, 2, 0)
         Me.tlpShnati.Controls.Add(Me.TableLayoutPanel6, 6, 0)
-        Me.tlpShnati.Location = New System.Drawing.Point(303, 74)
+        Me.tlpShnati.Location = New System.Drawing.Point(1, 174)
         Me.tlpShnati.Name = "tlpShnati"
         Me.tlpShnati.RowCount = 2
         Me.tlpShnati.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.tlpShnati.RowStyles.Add(New System.Windows.Forms.RowStyle())
-        Me.tlpShnati.Size = New System.Drawing.Size(73, 22)
+        Me.tlpShnati.Size = New System.Drawing.Size(890, 67)
         Me.tlpShnati.TabIndex = 363
         '
         'TableLayoutPanel6
