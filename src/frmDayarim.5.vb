@@ -313,7 +313,7 @@ Partial Public Class frmDayarim
         ' The indices follow the SELECT in HatzegLetterHistory: 0 = LetterId, 3 = Ldate, 4 =
         ' ToLetter, 5 = TochenLetter. LetterIdChoose is the key that the delete uses.
         LetterIdChoose = CType(dtgLettersHistory.Item(Temp, DataRowIndex).Value.ToString, Int64)    ' ערך המפתח של הרשומה שנבחרה
-        Me.txtLdateHistory.Text = dtgLettersHistory.Item(Temp + 3, DataRowIndex).Value.ToString
+        Me.txtLdateHistory.Value = dtgLettersHistory.Item(Temp + 3, DataRowIndex).Value
         Me.txtToHistory.Text = dtgLettersHistory.Item(Temp + 4, DataRowIndex).Value.ToString
         Me.txtTochenHistory.Text = dtgLettersHistory.Item(Temp + 5, DataRowIndex).Value.ToString
     End Sub

@@ -695,6 +695,7 @@ Partial Class frmDayarim
         '
         'txtAdate
         '
+        Me.txtAdate.CustomFormat = "dd/MM/yyyy"
         Me.txtAdate.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtAdate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.txtAdate.Location = New System.Drawing.Point(43, 159)
@@ -1097,6 +1098,7 @@ Partial Class frmDayarim
         '
         'txtAdateChoose
         '
+        Me.txtAdateChoose.CustomFormat = "dd/MM/yyyy"
         Me.txtAdateChoose.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtAdateChoose.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.txtAdateChoose.Location = New System.Drawing.Point(221, 16)
@@ -1181,6 +1183,7 @@ Partial Class frmDayarim
         '
         'txtLdate
         '
+        Me.txtLdate.CustomFormat = "dd/MM/yyyy"
         Me.txtLdate.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtLdate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.txtLdate.Location = New System.Drawing.Point(3, 81)
@@ -1344,6 +1347,7 @@ Partial Class frmDayarim
         '
         'dtgLettersHistory
         '
+        Me.dtgLettersHistory.AllowUserToAddRows = False
         Me.dtgLettersHistory.BackgroundColor = System.Drawing.Color.White
         Me.dtgLettersHistory.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TableLayoutPanel8.SetColumnSpan(Me.dtgLettersHistory, 2)
@@ -1376,6 +1380,7 @@ Partial Class frmDayarim
         '
         'txtLdateHistory
         '
+        Me.txtLdateHistory.CustomFormat = "dd/MM/yyyy"
         Me.txtLdateHistory.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtLdateHistory.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.txtLdateHistory.Location = New System.Drawing.Point(3, 116)
@@ -1503,14 +1508,14 @@ Partial Class frmDayarim
         Me.tlpPirteyDayar.Controls.Add(Me.Label12, 2, 2)
         Me.tlpPirteyDayar.Controls.Add(Me.Label5, 1, 2)
         Me.tlpPirteyDayar.Controls.Add(Me.Label4, 2, 0)
-        Me.tlpPirteyDayar.Location = New System.Drawing.Point(771, 75)
+        Me.tlpPirteyDayar.Location = New System.Drawing.Point(5, 345)
         Me.tlpPirteyDayar.Name = "tlpPirteyDayar"
         Me.tlpPirteyDayar.RowCount = 4
         Me.tlpPirteyDayar.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 15.0!))
         Me.tlpPirteyDayar.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
         Me.tlpPirteyDayar.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 15.0!))
         Me.tlpPirteyDayar.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 45.0!))
-        Me.tlpPirteyDayar.Size = New System.Drawing.Size(109, 26)
+        Me.tlpPirteyDayar.Size = New System.Drawing.Size(882, 150)
         Me.tlpPirteyDayar.TabIndex = 334
         '
         'tlpDayarim
@@ -1521,11 +1526,11 @@ Partial Class frmDayarim
         Me.tlpDayarim.ColumnCount = 1
         Me.tlpDayarim.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.tlpDayarim.Controls.Add(Me.dtgDayarim, 0, 0)
-        Me.tlpDayarim.Location = New System.Drawing.Point(158, 69)
+        Me.tlpDayarim.Location = New System.Drawing.Point(5, 60)
         Me.tlpDayarim.Name = "tlpDayarim"
         Me.tlpDayarim.RowCount = 1
         Me.tlpDayarim.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.tlpDayarim.Size = New System.Drawing.Size(91, 25)
+        Me.tlpDayarim.Size = New System.Drawing.Size(882, 280)
         Me.tlpDayarim.TabIndex = 335
         '
         'tlpAsefatDayarimNew
@@ -1538,11 +1543,11 @@ Partial Class frmDayarim
         Me.tlpAsefatDayarimNew.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 70.0!))
         Me.tlpAsefatDayarimNew.Controls.Add(Me.TableLayoutPanel1, 0, 0)
         Me.tlpAsefatDayarimNew.Controls.Add(Me.TableLayoutPanel2, 1, 0)
-        Me.tlpAsefatDayarimNew.Location = New System.Drawing.Point(493, 67)
+        Me.tlpAsefatDayarimNew.Location = New System.Drawing.Point(5, 60)
         Me.tlpAsefatDayarimNew.Name = "tlpAsefatDayarimNew"
         Me.tlpAsefatDayarimNew.RowCount = 1
         Me.tlpAsefatDayarimNew.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.tlpAsefatDayarimNew.Size = New System.Drawing.Size(91, 24)
+        Me.tlpAsefatDayarimNew.Size = New System.Drawing.Size(882, 435)
         Me.tlpAsefatDayarimNew.TabIndex = 336
         '
         'TableLayoutPanel1
@@ -1645,11 +1650,11 @@ Partial Class frmDayarim
         Me.tlpAsefotDayarim.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 61.30884!))
         Me.tlpAsefotDayarim.Controls.Add(Me.dtgAsefotDayarimList, 0, 0)
         Me.tlpAsefotDayarim.Controls.Add(Me.TableLayoutPanel5, 1, 0)
-        Me.tlpAsefotDayarim.Location = New System.Drawing.Point(401, 68)
+        Me.tlpAsefotDayarim.Location = New System.Drawing.Point(5, 60)
         Me.tlpAsefotDayarim.Name = "tlpAsefotDayarim"
         Me.tlpAsefotDayarim.RowCount = 1
         Me.tlpAsefotDayarim.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.tlpAsefotDayarim.Size = New System.Drawing.Size(78, 26)
+        Me.tlpAsefotDayarim.Size = New System.Drawing.Size(882, 435)
         Me.tlpAsefotDayarim.TabIndex = 337
         '
         'TableLayoutPanel5
@@ -1707,11 +1712,11 @@ Partial Class frmDayarim
         Me.tlpDayarNewLetter.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 73.72685!))
         Me.tlpDayarNewLetter.Controls.Add(Me.dtgLetterNew, 0, 0)
         Me.tlpDayarNewLetter.Controls.Add(Me.TableLayoutPanel6, 1, 0)
-        Me.tlpDayarNewLetter.Location = New System.Drawing.Point(290, 68)
+        Me.tlpDayarNewLetter.Location = New System.Drawing.Point(5, 60)
         Me.tlpDayarNewLetter.Name = "tlpDayarNewLetter"
         Me.tlpDayarNewLetter.RowCount = 1
         Me.tlpDayarNewLetter.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.tlpDayarNewLetter.Size = New System.Drawing.Size(87, 20)
+        Me.tlpDayarNewLetter.Size = New System.Drawing.Size(882, 435)
         Me.tlpDayarNewLetter.TabIndex = 338
         '
         'TableLayoutPanel6
@@ -1746,11 +1751,11 @@ Partial Class frmDayarim
         Me.tlpDayarimLetters.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 73.78191!))
         Me.tlpDayarimLetters.Controls.Add(Me.dtgDayarimLetter, 0, 0)
         Me.tlpDayarimLetters.Controls.Add(Me.TableLayoutPanel8, 1, 0)
-        Me.tlpDayarimLetters.Location = New System.Drawing.Point(683, 68)
+        Me.tlpDayarimLetters.Location = New System.Drawing.Point(5, 60)
         Me.tlpDayarimLetters.Name = "tlpDayarimLetters"
         Me.tlpDayarimLetters.RowCount = 1
         Me.tlpDayarimLetters.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.tlpDayarimLetters.Size = New System.Drawing.Size(78, 26)
+        Me.tlpDayarimLetters.Size = New System.Drawing.Size(882, 435)
         Me.tlpDayarimLetters.TabIndex = 339
         '
         'TableLayoutPanel8
@@ -1796,7 +1801,6 @@ Partial Class frmDayarim
         Me.TableLayoutPanel7.Controls.Add(Me.btnSave, 3, 0)
         Me.TableLayoutPanel7.Controls.Add(Me.btnBitul, 5, 0)
         Me.TableLayoutPanel7.Controls.Add(Me.btnVideo, 4, 0)
-        Me.TableLayoutPanel7.Enabled = False
         Me.TableLayoutPanel7.Location = New System.Drawing.Point(5, 499)
         Me.TableLayoutPanel7.Name = "TableLayoutPanel7"
         Me.TableLayoutPanel7.RowCount = 1
@@ -1819,7 +1823,6 @@ Partial Class frmDayarim
         Me.TableLayoutPanel9.Controls.Add(Me.btnLetterNew, 2, 0)
         Me.TableLayoutPanel9.Controls.Add(Me.btnLetterEmail, 1, 0)
         Me.TableLayoutPanel9.Controls.Add(Me.btnLetterPrint, 0, 0)
-        Me.TableLayoutPanel9.Enabled = False
         Me.TableLayoutPanel9.Location = New System.Drawing.Point(325, 502)
         Me.TableLayoutPanel9.Name = "TableLayoutPanel9"
         Me.TableLayoutPanel9.RowCount = 1
@@ -1843,7 +1846,6 @@ Partial Class frmDayarim
         Me.TableLayoutPanel10.Controls.Add(Me.btnAsefaNew, 2, 0)
         Me.TableLayoutPanel10.Controls.Add(Me.btnAsefaDelete, 3, 0)
         Me.TableLayoutPanel10.Controls.Add(Me.btnAsefaSave, 4, 0)
-        Me.TableLayoutPanel10.Enabled = False
         Me.TableLayoutPanel10.Location = New System.Drawing.Point(587, 502)
         Me.TableLayoutPanel10.Name = "TableLayoutPanel10"
         Me.TableLayoutPanel10.RowCount = 1
