@@ -297,6 +297,10 @@ Partial Public Class frmMain
         tlpNeches.Visible = False
         tlpShonot.Visible = False
         tlpMaazan.Visible = False
+        ' Mono's table layout keeps a hidden panel's cell, so the hidden groups give up row 2.
+        For Each tlpGroup As Control In {tlpDayarim, tlpTakbulim, tlpHotzaot, tlpNeches, tlpShonot, tlpMaazan}
+            tlpMain.SetRow(tlpGroup, -1)
+        Next
     End Sub
 
     Private Sub btnHotzaot_MouseLeave(sender As Object, e As EventArgs) Handles btnHotzaot.MouseLeave
