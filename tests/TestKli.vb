@@ -45,10 +45,15 @@ Public Module TestKli
     ''' </summary>
     Public Function HafelVeSgor(ByVal peula As Action, Optional ByVal tshuva As DialogResult = DialogResult.OK) As List(Of String)
         Dim lstNirim As New List(Of String)
+        Dim lstSgurim As New List(Of Form)
         Dim tmr As New Timer With {.Interval = 50}
         AddHandler tmr.Tick, Sub()
+                                 ' A dialog shown again (Mono keeps its old DialogResult) is closed again.
+                                 lstSgurim.RemoveAll(Function(f) Not f.Visible)
                                  For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                     If Not f.Modal OrElse f.DialogResult <> DialogResult.None Then Continue For
+                                     If Not f.Modal OrElse Not f.Visible OrElse lstSgurim.Contains(f) Then Continue For
+                                     lstSgurim.Add(f)
+                                     f.DialogResult = DialogResult.None
                                      Dim fldText As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                      lstNirim.Add(If(fldText Is Nothing, f.Name, CStr(fldText.GetValue(f))))
                                      f.DialogResult = If(fldText Is Nothing, DialogResult.Cancel, tshuva)
