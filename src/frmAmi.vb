@@ -1,3 +1,4 @@
 Public Class frmAmi
+    Inherits Form
 
 End Class

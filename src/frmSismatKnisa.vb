@@ -71,6 +71,8 @@ Public Class frmSismatKnisa
             MsgBox(DbKoev, MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight, "שגיאת התחברות למסד הנתונים")
             Me.Close()
         End Try
+        '-----סירוב רשיון סוגר את הטופס, ואין להמשיך לחלון הראשי-------
+        If Me.IsDisposed Then Exit Sub
 
         Try
             ds.Clear()

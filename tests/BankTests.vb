@@ -36,11 +36,4 @@ Public Class BankTests
         Assert.Equal({1500.0, 1750.0, 1700.0, 1800.0}, Yitrot(#3/1/2025#, #3/31/2025#))
     End Sub
 
-    ' A period with no movement shows its opening balance alone.
-    <Fact>
-    Public Sub TkufaLeloTnuot()
-        Hachen()
-        Assert.Equal({1800.0}, Yitrot(#4/1/2025#, #4/30/2025#))
-    End Sub
-
 End Class

@@ -30,25 +30,28 @@ Public Class DayarimTests
         f.Close()
     End Sub
 
+    ' The main window's new-tenant button opens the form in mode 2.
     <Fact>
     Public Sub DayarChadash()
         Hachen()
-        Dim f = Patach(2)
-        Assert.Equal("3", f.txtDiraNum.Text)
-        f.txtLname.Text = "Mizrahi"
-        Assert.Equal({"הוספת הדייר החדש בוצעה בהצלחה"}, HafelVeSgor(Sub() f.btnSave.PerformClick()))
-        Assert.Equal("Mizrahi", Sql("SELECT Lname FROM tblDayarim WHERE DiraNum = 3").Rows(0)(0))
-        Assert.Equal("4", f.txtDiraNum.Text)
+        BeTochDialog(Of frmDayarim)(Sub() Kra(My.Forms.frmMain, "btnDayarNew_Click", Nothing, EventArgs.Empty),
+            Sub(f)
+                Assert.Equal("3", f.txtDiraNum.Text)
+                f.txtLname.Text = "Mizrahi"
+                Assert.Equal({"הוספת הדייר החדש בוצעה בהצלחה"}, HafelVeSgor(Sub() f.btnSave.PerformClick()))
+                Assert.Equal("Mizrahi", Sql("SELECT Lname FROM tblDayarim WHERE DiraNum = 3").Rows(0)(0))
+                Assert.Equal("4", f.txtDiraNum.Text)
 
-        ' An apartment already there, and a missing family name, are refused.
-        f.txtDiraNum.Text = "1"
-        f.txtLname.Text = "Peretz"
-        Assert.Contains("דירה זו כבר קיימת במאגר הנתונים", HafelVeSgor(Sub() f.btnSave.PerformClick())(0))
-        f.txtDiraNum.Text = "4"
-        f.txtLname.Text = ""
-        Assert.Equal({"שם משפחה הוא שדה חובה"}, HafelVeSgor(Sub() f.btnSave.PerformClick()))
-        Assert.Equal(3L, Sql("SELECT COUNT(*) FROM tblDayarim").Rows(0)(0))
-        f.Close()
+                ' An apartment already there, and a missing family name, are refused.
+                f.txtDiraNum.Text = "1"
+                f.txtLname.Text = "Peretz"
+                Assert.Contains("דירה זו כבר קיימת במאגר הנתונים", HafelVeSgor(Sub() f.btnSave.PerformClick())(0))
+                f.txtDiraNum.Text = "4"
+                f.txtLname.Text = ""
+                Assert.Equal({"שם משפחה הוא שדה חובה"}, HafelVeSgor(Sub() f.btnSave.PerformClick()))
+                Assert.Equal(3L, Sql("SELECT COUNT(*) FROM tblDayarim").Rows(0)(0))
+            End Sub)
+        Assert.Equal(2, Variables.DayarimPeulaIndicator)
     End Sub
 
     <Fact>

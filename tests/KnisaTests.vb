@@ -22,14 +22,18 @@ Public Class KnisaTests
         My.Forms.frmMain.Hide()
     End Sub
 
+    ' A licence row changed by hand is refused: its message shows, and the start ends there.
     <Fact>
-    Public Sub DayarChadashPotechMatzav2()
+    Public Sub RishayonMezuyafNidche()
         BsisNetunimChadash()
         Sql("INSERT INTO tblNeches (Address,City,Zip,VaadEmail) VALUES ('הרצל 1','חיפה','00000','x')")
-        Variables.NechesIdChoose = 1
-        Dim lstNirim = HafelVeSgor(Sub() Kra(My.Forms.frmMain, "btnDayarNew_Click", Nothing, EventArgs.Empty))
-        Assert.Equal({"frmDayarim"}, lstNirim)
-        Assert.Equal(2, Variables.DayarimPeulaIndicator)
+        Sql("INSERT INTO tblUser (RegNum,ModoulType,RegStartDate,RegEndDate,PasValid,HdSn,Reshet,NechesMax) VALUES (2.02,'Full',@p0,@p1,'1234','','כן',2)", Today, Today.AddDays(30))
+        Sql("INSERT INTO tblEntries (EnterDate,EnterTime) VALUES (@p0,'08:00')", Today)
+        My.Forms.frmMain.Hide()
+        Dim lstNirim = HafelVeSgor(Sub() My.Forms.frmSismatKnisa.Show())
+        Assert.Contains("נראה שמסד הנתונים נפרץ", Assert.Single(lstNirim))
+        Assert.False(My.Forms.frmMain.Visible)
+        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM tblEntries").Rows(0)(0))
     End Sub
 
     <Fact>

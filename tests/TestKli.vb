@@ -45,7 +45,8 @@ Public Module TestKli
     ''' </summary>
     Public Function HafelVeSgor(ByVal peula As Action, Optional ByVal tshuva As DialogResult = DialogResult.OK) As List(Of String)
         Dim lstNirim As New List(Of String)
-        Dim lstSgurim As New List(Of Form)
+        ' A dialog already open when the job starts is the one it works in, and stays open.
+        Dim lstSgurim As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
         Dim tmr As New Timer With {.Interval = 50}
         AddHandler tmr.Tick, Sub()
                                  ' A dialog shown again (Mono keeps its old DialogResult) is closed again.
@@ -67,6 +68,33 @@ Public Module TestKli
         End Try
         Return lstNirim
     End Function
+
+    ''' <summary>
+    ''' Runs a job that opens a form of type T as a dialog, as the main window's buttons do; once it
+    ''' shows, goof works in it, then it is closed. What goof throws is thrown after the job ends.
+    ''' </summary>
+    Public Sub BeTochDialog(Of T As Form)(ByVal peula As Action, ByVal goof As Action(Of T))
+        Dim exTaut As Exception = Nothing
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 Dim frm As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                 If frm Is Nothing Then Return
+                                 tmr.Stop()
+                                 Try
+                                     goof(frm)
+                                 Catch ex As Exception
+                                     exTaut = ex
+                                 End Try
+                                 frm.Close()
+                             End Sub
+        tmr.Start()
+        Try
+            peula()
+        Finally
+            tmr.Dispose()
+        End Try
+        If exTaut IsNot Nothing Then Throw exTaut
+    End Sub
 
     ''' <summary>Calls a form's own Private handler or method by name.</summary>
     Public Function Kra(ByVal obj As Object, ByVal strShem As String, ParamArray args() As Object) As Object
