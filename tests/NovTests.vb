@@ -81,4 +81,22 @@ Public Class NovTests
         frm.Close()
     End Sub
 
+    ' More properties than were paid for: the vendor's licence file (through http_proxy, see .ci/test)
+    ' gives no such number, so the request is refused and NechesMax stays.
+    <Fact>
+    Public Sub HosafatNechasimLoShulma()
+        BsisNetunimChadash()
+        Sql("INSERT INTO tblUser (RegNum,ModoulType,RegStartDate,RegEndDate,PasValid,HdSn,Reshet,NechesMax) VALUES (2.02,'Demo',@p0,@p1,'1234','x','לא',2)", Today, Today.AddDays(30))
+        Variables.NihulNechesMax = 2
+        Dim frm As frmNov = My.Forms.frmNov
+        frm.Show()
+        frm.btnHosafatNechesNumbers.PerformClick()
+        frm.txtKamutNechasimReqest.Text = "5"
+        Assert.Equal({"כמות הנכסים שציינת אינה מתאימה לכמות הנכסים עבורם שילמת. נא בדוק שוב ובצע תיקון"},
+                     HafelVeSgor(Sub() Kra(frm.txtKamutNechasimReqest, "OnKeyDown", New KeyEventArgs(Keys.Return))))
+        Assert.False(frm.btnKamutNechasimHafel.Enabled)
+        Assert.Equal(2, Sql("SELECT NechesMax FROM tblUser").Rows(0)(0))
+        frm.Close()
+    End Sub
+
 End Class
