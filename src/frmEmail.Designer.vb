@@ -428,13 +428,13 @@ Partial Class frmEmail
         Me.tlpShonot.Controls.Add(Me.btnGibuyNov, 0, 2)
         Me.tlpShonot.Controls.Add(Me.btnHamlatza, 0, 0)
         Me.tlpShonot.Controls.Add(Me.btnNovContact, 0, 1)
-        Me.tlpShonot.Location = New System.Drawing.Point(649, 516)
+        Me.tlpShonot.Location = New System.Drawing.Point(524, 75)
         Me.tlpShonot.Name = "tlpShonot"
         Me.tlpShonot.RowCount = 3
         Me.tlpShonot.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
         Me.tlpShonot.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
         Me.tlpShonot.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
-        Me.tlpShonot.Size = New System.Drawing.Size(93, 25)
+        Me.tlpShonot.Size = New System.Drawing.Size(359, 150)
         Me.tlpShonot.TabIndex = 337
         '
         'tlpEmailDayarim

@@ -174,9 +174,7 @@ Public Class frmGviya
         ' VB array bounds are upper indexes, so each array has MaxRowsGV + 1 slots and the last
         ' one is never filled.
         Dim MispareyDirot(MaxRowsGV) As Integer
-        ' The sums are stored as Integer, so each Double total is rounded to a whole amount, with
-        ' halves going to the even number.
-        Dim SikumChovDayar(MaxRowsGV) As Integer
+        Dim SikumChovDayar(MaxRowsGV) As Double
 
         Dim incDecGV As Integer = 0
         While incDecGV <> MaxRowsGV

@@ -339,7 +339,6 @@ Partial Class frmHafkadot
         'btnCheshbonBankDetailsUpdate
         '
         Me.btnCheshbonBankDetailsUpdate.Anchor = System.Windows.Forms.AnchorStyles.Top
-        Me.btnCheshbonBankDetailsUpdate.Enabled = False
         Me.btnCheshbonBankDetailsUpdate.Location = New System.Drawing.Point(1, 3)
         Me.btnCheshbonBankDetailsUpdate.Name = "btnCheshbonBankDetailsUpdate"
         Me.btnCheshbonBankDetailsUpdate.Size = New System.Drawing.Size(104, 40)

@@ -52,7 +52,7 @@ Public Class frmTizkorot
             Case 2
                 sqlTZ = "SELECT TizkoretId,NechesId,TDate,TTime,Butza,Tizkoret FROM tblTizkoret WHERE (NechesId = " & Variables.NechesIdChoose & ") AND (Butza = False) ORDER BY TDate DESC,TTime DESC"
             Case 3
-                sqlTZ = "SELECT TizkoretId,NechesId,TDate,TTime,Butza,Tizkoret FROM tblTizkoret ORDER BY TDate DESC,TTime DESC"
+                sqlTZ = "SELECT TizkoretId,NechesId,TDate,TTime,Butza,Tizkoret FROM tblTizkoret WHERE (NechesId = " & Variables.NechesIdChoose & ") ORDER BY TDate DESC,TTime DESC"
         End Select
         If String.IsNullOrEmpty(txtSearch.Text) = True Then
             sqlTZ = sqlTZ

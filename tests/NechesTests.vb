@@ -181,10 +181,14 @@ Public Class NechesTests
         f.dtgTizkoret(4, 0).Value = True
         Kra(f, "dtgTizkoret_CellEndEdit", Nothing, Nothing)
         Assert.True(CBool(Sql("SELECT Butza FROM tblTizkoret").Rows(0)(0)))
+        ' "All" lists this property's tasks only, not another property's.
+        Sql("INSERT INTO tblTizkoret (NechesId,Tizkoret) VALUES (2,'של נכס אחר')")
+        f.optHakol.Checked = True
+        Assert.Equal(1, f.dtgTizkoret.Rows.Count)
         ' Its row chosen and the Delete key pressed.
         f.dtgTizkoret.Rows(0).Selected = True
         Kra(f, "dtgTizkoret_KeyDown", f.dtgTizkoret, New KeyEventArgs(Keys.Delete))
-        Assert.Equal(0, Sql("SELECT * FROM tblTizkoret").Rows.Count)
+        Assert.Equal(0, Sql("SELECT * FROM tblTizkoret WHERE NechesId = 1").Rows.Count)
         f.Close()
     End Sub
 
