@@ -95,6 +95,12 @@ Partial Public Class frmDayarim
         End Select
     End Sub
 
+    Private Sub frmDayarim_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' ShowDialog only hides the form, so its grids would stay bound to the tables that the next
+        ' Load fills again. Disposing the default instance makes each opening a new form.
+        Me.Dispose()
+    End Sub
+
     Private Sub LoadDayarimListForLetter()
         con.Open()
         ' On Error Resume Next starts after con.Open, so a failed open still raises. Later errors

@@ -19,6 +19,16 @@ Public Class DayarimTests
         Return My.Forms.frmDayarim
     End Function
 
+    ''' <summary>
+    ''' Opens the form again as the main window does, on its default instance: its button shows it
+    ''' as a dialog (closed here at once), and the next opening shows that instance again.
+    ''' </summary>
+    Private Function PatachShuv(ByVal strKaftor As String) As frmDayarim
+        Assert.Equal({"frmDayarim"}, HafelVeSgor(Sub() Kra(My.Forms.frmMain, strKaftor, Nothing, EventArgs.Empty)))
+        My.Forms.frmDayarim.Show()
+        Return My.Forms.frmDayarim
+    End Function
+
     <Fact>
     Public Sub RshimaVeHadpasa()
         Hachen()
@@ -90,8 +100,10 @@ Public Class DayarimTests
         Assert.Equal({"הוספת האסיפה החדשה בוצעה בהצלחה"}, HafelVeSgor(Sub() f.btnAsefaSave.PerformClick()))
         Assert.Equal(Today, CDate(Sql("SELECT ADate FROM tblAsefa WHERE Bead = 2 AND SachMishtatfim = 2").Rows(0)(0)))
 
-        ' Shown again with its participants, printed (report 3), sent by e-mail, deleted.
-        f = Patach(5)
+        ' Opened again from the main window, listed with its participants; printed (report 3), sent
+        ' by e-mail, deleted.
+        f = PatachShuv("btnAsefa_Click")
+        Assert.Equal("Gag", f.dtgAsefotDayarimList(3, 0).Value)
         Assert.Equal("Gag", f.txtSubjectCoose.Text)
         Assert.Equal("דירה 1 - Dana Cohen" & vbCrLf & "דירה 2 - Rina Levi" & vbCrLf, f.txtMishtatfim.Text)
         Dim rpv = My.Forms.frmReview.rpvAsefa
@@ -116,8 +128,9 @@ Public Class DayarimTests
         f.txtTochenLetterNew.Text = "Please pay"
         Assert.Equal({"המכתב החדש נשמר  בהצלחה"}, HafelVeSgor(Sub() f.btnLetterSave.PerformClick()))
 
-        ' The history, newest first, after a tenant with none; the older letter with its own date.
-        f = Patach(6)
+        ' Opened again from the main window: the history, newest first, after a tenant with none;
+        ' the older letter with its own date.
+        f = PatachShuv("btnDayarLetter_Click")
         f.dtgDayarimLetter.CurrentCell = f.dtgDayarimLetter(2, 1)
         Assert.False(f.dtgLettersHistory.Visible)
         f.dtgDayarimLetter.CurrentCell = f.dtgDayarimLetter(2, 0)
