@@ -20,8 +20,8 @@ Public Class DayarimTests
     End Function
 
     ''' <summary>
-    ''' Opens the form again as the main window does, on its default instance: its button shows it
-    ''' as a dialog (closed here at once), and the next opening shows that instance again.
+    ''' Opens the form again as the main window does: its button shows the default instance as a
+    ''' dialog (closed here at once), then the form that the next opening gets is shown.
     ''' </summary>
     Private Function PatachShuv(ByVal strKaftor As String) As frmDayarim
         Assert.Equal({"frmDayarim"}, HafelVeSgor(Sub() Kra(My.Forms.frmMain, strKaftor, Nothing, EventArgs.Empty)))
