@@ -47,25 +47,18 @@ Public Module TestKli
         Dim lstNirim As New List(Of String)
         ' A dialog already open when the job starts is the one it works in, and stays open.
         Dim lstSgurim As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 ' A dialog shown again (Mono keeps its old DialogResult) is closed again.
-                                 lstSgurim.RemoveAll(Function(f) Not f.Visible)
-                                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                     If Not f.Modal OrElse Not f.Visible OrElse lstSgurim.Contains(f) Then Continue For
-                                     lstSgurim.Add(f)
-                                     f.DialogResult = DialogResult.None
-                                     Dim fldText As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                     lstNirim.Add(If(fldText Is Nothing, f.Name, CStr(fldText.GetValue(f))))
-                                     f.DialogResult = If(fldText Is Nothing, DialogResult.Cancel, tshuva)
-                                 Next
-                             End Sub
-        tmr.Start()
-        Try
-            peula()
-        Finally
-            tmr.Dispose()
-        End Try
+        HafelImShaon(peula, Sub(tmr)
+            ' A dialog shown again (Mono keeps its old DialogResult) is closed again.
+            lstSgurim.RemoveAll(Function(f) Not f.Visible)
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                If Not f.Modal OrElse Not f.Visible OrElse lstSgurim.Contains(f) Then Continue For
+                lstSgurim.Add(f)
+                f.DialogResult = DialogResult.None
+                Dim fldText As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                lstNirim.Add(If(fldText Is Nothing, f.Name, CStr(fldText.GetValue(f))))
+                f.DialogResult = If(fldText Is Nothing, DialogResult.Cancel, tshuva)
+            Next
+        End Sub)
         Return lstNirim
     End Function
 
@@ -75,25 +68,30 @@ Public Module TestKli
     ''' </summary>
     Public Sub BeTochDialog(Of T As Form)(ByVal peula As Action, ByVal goof As Action(Of T))
         Dim exTaut As Exception = Nothing
+        HafelImShaon(peula, Sub(tmr)
+            Dim frm As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+            If frm Is Nothing Then Return
+            tmr.Stop()
+            Try
+                goof(frm)
+            Catch ex As Exception
+                exTaut = ex
+            End Try
+            frm.Close()
+        End Sub)
+        If exTaut IsNot Nothing Then Throw exTaut
+    End Sub
+
+    ''' <summary>Runs a job while a timer calls tik every 50 ms.</summary>
+    Private Sub HafelImShaon(ByVal peula As Action, ByVal tik As Action(Of Timer))
         Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 Dim frm As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                                 If frm Is Nothing Then Return
-                                 tmr.Stop()
-                                 Try
-                                     goof(frm)
-                                 Catch ex As Exception
-                                     exTaut = ex
-                                 End Try
-                                 frm.Close()
-                             End Sub
+        AddHandler tmr.Tick, Sub() tik(tmr)
         tmr.Start()
         Try
             peula()
         Finally
             tmr.Dispose()
         End Try
-        If exTaut IsNot Nothing Then Throw exTaut
     End Sub
 
     ''' <summary>Calls a form's own Private handler or method by name.</summary>
