@@ -316,10 +316,10 @@ Partial Public Class frmDayarim
         ' property.
         MaxRows = ds.Tables("DayarimList").Rows.Count
 
-        ' With no rows the index is -1. The error on the next line is skipped, and
-        ' MisparDiraAcharon keeps its previous value.
+        ' With no rows, MisparDiraAcharon is 0, so the next suggested number is 1.
         incDec = MaxRows - 1
-        MisparDiraAcharon = ds.Tables("DayarimList").Rows(incDec).Item("DiraNum")
+        MisparDiraAcharon = 0
+        If MaxRows > 0 Then MisparDiraAcharon = ds.Tables("DayarimList").Rows(incDec).Item("DiraNum")
 
         con.Close()
 
@@ -390,6 +390,7 @@ Partial Public Class frmDayarim
             Exit Sub
         End If
         con.Open()
+        Try
         dsUC.Clear()
         ' Filtering on both DayarId and NechesId limits the update to a tenant of the current
         ' property.
@@ -412,6 +413,10 @@ Partial Public Class frmDayarim
         ' Remark is written here even though it is not shown in the tenant grid.
         dsUC.Tables("Idkun").Rows(0).Item("Remark") = txtRemark.Text
         daUC.Update(dsUC, "Idkun")
+        Catch ex As Exception
+            con.Close()
+            Throw
+        End Try
 
         MsgBox("פרטי הדייר עודכנו בהצלחה", MsgBoxStyle.Information, "עדכון פרטים")
         con.Close()
@@ -578,8 +583,8 @@ Partial Public Class frmDayarim
                 lstDayarim.Items.Add("דירה " & DiraNumMishtatef & " - " & LnameMishtatef)
             End If
         Next
-        ' Selecting index 0 needs at least one item in the list.
-        lstDayarim.SelectedIndex = 0
+        ' Index 0 is selected only when the list has at least one item.
+        If lstDayarim.Items.Count > 0 Then lstDayarim.SelectedIndex = 0
         con.Close()
     End Sub
 
