@@ -228,13 +228,21 @@ Partial Public Class frmDayarim
         DataRowIndex = dtgDayarimLetter.CurrentRow.Index
         Temp = 0
 
-        On Error Resume Next
-        ' On Error Resume Next: a cell that will not convert keeps the previous DayarIdLetter, and
-        ' the history reload still runs for that old tenant.
-        DayarIdLetter = CType(dtgDayarimLetter.Item(Temp, DataRowIndex).Value.ToString, Int64)
-        NechesIdLetter = CType(dtgDayarimLetter.Item(Temp + 1, DataRowIndex).Value.ToString, Int64)
+        ' A cell that will not convert, or a failed history query, leaves no history shown and
+        ' the connection closed.
+        Try
+            DayarIdLetter = CType(dtgDayarimLetter.Item(Temp, DataRowIndex).Value.ToString, Int64)
+            NechesIdLetter = CType(dtgDayarimLetter.Item(Temp + 1, DataRowIndex).Value.ToString, Int64)
 
-        HatzegLetterHistory()
+            HatzegLetterHistory()
+        Catch ex As Exception
+            con.Close()
+            dsNW.Clear()
+            Me.dtgLettersHistory.Visible = False
+            Me.btnLetterPrint.Visible = False
+            Me.btnLetterEmail.Visible = False
+            Me.btnLetterDelete.Visible = False
+        End Try
     End Sub
 
     Private Sub HatzegLetterHistory()
