@@ -223,12 +223,14 @@ Partial Public Class frmDochIncomeExpense
             End If
         Next Mone
         ' The column names are read back by name in btnPrint_Click.
-        With dtgSikum
-            .Columns.Add("DescOut", "סוג הוצאה")
-            .Columns.Add("SchumOut", "סך הוצאה")
-            .Columns.Add("DescIn", "סוג תקבול")
-            .Columns.Add("SchumIn", "סך תקבול")
-        End With
+        If Not dtgSikum.Columns.Contains("DescOut") Then
+            With dtgSikum
+                .Columns.Add("DescOut", "סוג הוצאה")
+                .Columns.Add("SchumOut", "סך הוצאה")
+                .Columns.Add("DescIn", "סוג תקבול")
+                .Columns.Add("SchumIn", "סך תקבול")
+            End With
+        End If
         dtgSikum.Rows.Clear()
         For Mone = 0 To RecCountBigger - 1
             dtgSikum.Rows.Add()
