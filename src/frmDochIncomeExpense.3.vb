@@ -234,7 +234,7 @@ Partial Public Class frmDochIncomeExpense
         dsBD.Tables("BankDetailsUpdate").Rows(0)("CheshbonNum") = txtCheshbonNum.Text
         daBD.Update(dsBD, "BankDetailsUpdate")
         con.Close()
-        MsgBox("פרטי חשבון בנק הועד עודכנו בהצלחה", MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Critical, "עדכון פרטי חשבון")
+        MsgBox("פרטי חשבון בנק הועד עודכנו בהצלחה", MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, "עדכון פרטי חשבון")
 
         ' This is set before the Show handler reruns, so anything that handler reads from
         ' ItratPtichaBank is the value just saved.
