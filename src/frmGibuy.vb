@@ -138,18 +138,19 @@ Public Class frmGibuy
         Me.Cursor = Cursors.WaitCursor
 
 
-        ' hh is the 12-hour field of the format, so a backup taken at 14:05:09 gets the suffix
-        ' 02-05-09.
-        Dim DateAndHour As String = Format(Now, "hh-mm-ss")
+        ' HH is the 24-hour field of the format, so a backup taken at 14:05:09 gets the suffix
+        ' 14-05-09.
+        Dim DateAndHour As String = Format(Now, "HH-mm-ss")
         Dim BefFlNm, PathBackUp, ThisPathBackUp, SourcePath As String
 
         ' Folder name is GibuyNov-d-m-yyyy-time, with no leading zeros on day or month. For
-        ' example, 3 July at 14:05:09 gives GibuyNov-3-7-<year>-02-05-09.
+        ' example, 3 July at 14:05:09 gives GibuyNov-3-7-<year>-14-05-09.
         PathBackUp = txtDirectoryDestination.Text & "\" & "GibuyNov-" & _
         DatePart("d", Now) & "-" & DatePart("m", Now) & "-" & DatePart("yyyy", Now) & "-" & DateAndHour
 
         ' CreateDirectory also creates missing parent folders and does nothing if the folder
         ' already exists.
+        Try
         Directory.CreateDirectory(PathBackUp)
 
         BefFlNm = "\" & "NovDb.mdb"
@@ -158,6 +159,11 @@ Public Class frmGibuy
         ThisPathBackUp = PathBackUp & BefFlNm
 
         FileCopy(SourcePath, ThisPathBackUp)
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MsgBox("הגיבוי נכשל" & vbCrLf & ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRtlReading, "גיבוי")
+            Exit Sub
+        End Try
 
         Me.Cursor = Cursors.Default
 
