@@ -200,6 +200,9 @@ Public Class frmIndexes
 
         txtShemChaverVaad.Text = ""
         con.Open()
+        ' From here on, errors continue at the next line, so con.Close still runs when the
+        ' property has no rows and Rows(0) fails.
+        On Error Resume Next
 
         ds.Clear()
 
@@ -355,7 +358,7 @@ Public Class frmIndexes
     Private Sub btnVMUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVMUpdate.Click
 
 
-        If txtShemChaverVaad.Text = "הנהלה" Then
+        If txtShemChaverVaad.Text = "הנהלה" Or ShemChaverVaad = "הנהלה" Then
 
             MsgBox("לא ניתן לשנות להוסיף או למחוק את הנהלה", vbCritical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "לא ניתן לבצע פעולה זו")
             Exit Sub
@@ -410,7 +413,7 @@ Public Class frmIndexes
 
     Private Sub btnVMDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVMDelete.Click
 
-        If txtShemChaverVaad.Text = "הנהלה" Then
+        If txtShemChaverVaad.Text = "הנהלה" Or ShemChaverVaad = "הנהלה" Then
 
             MsgBox("לא ניתן לשנות להוסיף או למחוק את הנהלה", vbCritical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "לא ניתן לבצע פעולה זו")
             Exit Sub
@@ -600,7 +603,7 @@ Public Class frmIndexes
     Private Sub btnSugTakbulUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSugTakbulUpdate.Click
 
 
-        If txtSugTakbul.Text = "ועד בית" Then
+        If txtSugTakbul.Text = "ועד בית" Or ShemSugTakbul = "ועד בית" Then
 
             MsgBox("לא ניתן לשנות להוסיף או למחוק את ועד בית", vbCritical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "לא ניתן לבצע פעולה זו")
             Exit Sub
@@ -617,6 +620,15 @@ Public Class frmIndexes
         End If
 
         con.Open()
+        Call BdokKfilutSugTakbul()
+        If SugTakbulKaful = 1 Then
+
+            MsgBox("סוג תקבול זה כבר קיים, נסה שם אחר", vbCritical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "כפילות")
+            con.Close()
+            txtSugTakbul.Focus()
+            Exit Sub
+
+        End If
 
         dsUC.Clear()
         ' SugTakbulId must stay in this select so the command builder can key the UPDATE on it.
@@ -639,7 +651,7 @@ Public Class frmIndexes
     End Sub
     Private Sub btnSugTakbulDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSugTakbulDelete.Click
 
-        If txtSugTakbul.Text = "ועד בית" Then
+        If txtSugTakbul.Text = "ועד בית" Or ShemSugTakbul = "ועד בית" Then
 
             MsgBox("לא ניתן לשנות להוסיף או למחוק את ועד בית", vbCritical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "לא ניתן לבצע פעולה זו")
             Exit Sub
@@ -762,7 +774,7 @@ Public Class frmIndexes
     End Sub
     Private Sub btnSugHotzaaUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSugHotzaaUpdate.Click
 
-        If txtSugHotzaa.Text = "שונות" Then
+        If txtSugHotzaa.Text = "שונות" Or ShemSugHotzaa = "שונות" Then
 
             MsgBox("לא ניתן לשנות להוסיף או למחוק את שונות", vbCritical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "לא ניתן לבצע פעולה זו")
             Exit Sub
@@ -779,6 +791,15 @@ Public Class frmIndexes
         End If
 
         con.Open()
+        Call BdokKfilutSugHotzaa()
+        If SugHotzaaKaful = 1 Then
+
+            MsgBox("סוג הוצאה זה כבר קיים, נסה שם אחר", vbCritical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "כפילות")
+            con.Close()
+            txtSugHotzaa.Focus()
+            Exit Sub
+
+        End If
 
         dsUC.Clear()
         ' SugHotzaaId must stay in this select so the command builder can key the UPDATE on it.
@@ -803,7 +824,7 @@ Public Class frmIndexes
 
     Private Sub btnSugHotzaaDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSugHotzaaDelete.Click
 
-        If txtSugHotzaa.Text = "שונות" Then
+        If txtSugHotzaa.Text = "שונות" Or ShemSugHotzaa = "שונות" Then
 
             MsgBox("לא ניתן לשנות להוסיף או למחוק את שונות", vbCritical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "לא ניתן לבצע פעולה זו")
             Exit Sub

@@ -139,6 +139,13 @@ Public Class NechesTests
             r(0).Text = "תריס"
             Assert.Single(Lachatz(f, r(2) & "AddNew_Click"))
             Assert.Equal(strRishon & ",תריס", Shemot(r))
+            ' The built-in first row chosen and another name typed: it is neither renamed nor deleted.
+            dtg.CurrentCell = dtg(2, 1)
+            dtg.CurrentCell = dtg(2, 0)
+            r(0).Text = "תקרה"
+            Assert.Contains("לא ניתן לשנות", Lachatz(f, r(2) & "Update_Click").Single())
+            Assert.Contains("לא ניתן לשנות", Lachatz(f, r(2) & "Delete_Click", DialogResult.Yes).Single())
+            Assert.Equal(strRishon & ",תריס", Shemot(r))
             ' The row chosen in the grid is the one updated, then deleted.
             dtg.CurrentCell = dtg(2, 1)
             r(0).Text = "תקרה"
@@ -160,6 +167,15 @@ Public Class NechesTests
             Lachatz(f, r(2) & "AddNew_Click")
             r(0).Text = "תריס"
             Assert.Contains("כבר קיים, נסה שם אחר", Lachatz(f, r(2) & "AddNew_Click").Single())
+            Assert.Equal(1L, Sql("SELECT count(*) FROM " & r(3) & " WHERE " & r(4) & " = 'תריס'").Rows(0)(0))
+            ' Nor is another row renamed to it.
+            r(0).Text = "תקרה"
+            Lachatz(f, r(2) & "AddNew_Click")
+            Dim dtg As DataGridView = r(1)
+            dtg.CurrentCell = dtg(2, 2)
+            dtg.CurrentCell = dtg(2, 1)
+            r(0).Text = "תריס"
+            Assert.Contains("כבר קיים, נסה שם אחר", Lachatz(f, r(2) & "Update_Click").Single())
             Assert.Equal(1L, Sql("SELECT count(*) FROM " & r(3) & " WHERE " & r(4) & " = 'תריס'").Rows(0)(0))
         Next
         f.Close()
