@@ -116,10 +116,12 @@ Partial Public Class frmMain
             Dim link As String
             link = "http://site.example/webfiles/vaadview/masach-rashi.txt"
 
-            Dim wc As New System.Net.WebClient
-            Dim sr As New System.IO.StreamReader(wc.OpenRead(link))
+            Using wc As New System.Net.WebClient
+                Using sr As New System.IO.StreamReader(wc.OpenRead(link))
 
-            Site = sr.ReadToEnd()
+                    Site = sr.ReadToEnd()
+                End Using
+            End Using
         Catch ex As Exception
             Site = ""
         End Try
