@@ -671,12 +671,14 @@ Partial Public Class frmMain
         Try
 
             Dim hodaatptichaInternet = "http://guides.example/webfiles/vaadview/hodaa-dayar.txt"
-            Dim objClientHodaat As New WebClient
+            Using objClientHodaat As New WebClient
             'Open connection and read from the internet file
-            Dim objReaderHodaat As New System.IO.StreamReader(objClientHodaat.OpenRead(hodaatptichaInternet))
+            Using objReaderHodaat As New System.IO.StreamReader(objClientHodaat.OpenRead(hodaatptichaInternet))
             ' The whole remote file is shown as is. StreamReader decodes it as UTF-8 unless the
             ' file starts with a byte order mark for another encoding.
             txtMessages.Text = objReaderHodaat.ReadToEnd
+            End Using
+            End Using
         Catch ex As Exception
 
             txtMessages.Text = "עבודה נעימה"
