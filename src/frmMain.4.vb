@@ -169,9 +169,11 @@ Partial Public Class frmMain
         Dim HtmlCode As String
         Try
             Dim myRequest As Net.HttpWebRequest = Net.WebRequest.Create("http://updates.example/webfiles/Hafaala/Update.txt")
-            Dim myResponse As Net.HttpWebResponse = myRequest.GetResponse()
-            Dim ReadFromWeb As IO.StreamReader = New IO.StreamReader(myResponse.GetResponseStream())
-            HtmlCode = ReadFromWeb.ReadToEnd()
+            Using myResponse As Net.HttpWebResponse = myRequest.GetResponse()
+                Using ReadFromWeb As IO.StreamReader = New IO.StreamReader(myResponse.GetResponseStream())
+                    HtmlCode = ReadFromWeb.ReadToEnd()
+                End Using
+            End Using
         Catch
             HtmlCode = ""
         End Try
@@ -187,7 +189,7 @@ Partial Public Class frmMain
         End If
 
 
-        If HtmlCode.Contains(SoftVersion) Then
+        If HtmlCode = "" OrElse HtmlCode.Contains(SoftVersion) Then
             IdkunNewAvailable = Nothing
         Else
             IdkunNewAvailable = "מנוי תוכנה, שלום" & vbCrLf

@@ -5,8 +5,10 @@
 #   not a disk serial (eight hex digits, frmNov's new disk) and with Val() 0, fewer than any number of
 #   properties frmNov lets one ask for.
 # - the two downloads (showmypc.exe, NovUpdate.exe): a small placeholder file.
+# - the latest version (.../webfiles/Hafaala/Update.txt): the one given as the second argument;
+#   without one, 404, and the program takes its own version as the latest.
 # - anything else: 404.
-# Usage: python3 SharatSapak.py port (0: a free one); prints the port once it serves.
+# Usage: python3 SharatSapak.py port [latest version] (port 0: a free one); prints the port once it serves.
 import http.server, posixpath, sys, urllib.parse
 
 SIRUV = "Refused"
@@ -19,6 +21,8 @@ class Sapak(http.server.BaseHTTPRequestHandler):
             guf = (SIRUV + "\r\n").encode()
         elif posixpath.basename(nativ) in ("showmypc.exe", "NovUpdate.exe"):
             guf = b"placeholder of " + posixpath.basename(nativ).encode() + b"\n"
+        elif nativ.endswith("/webfiles/Hafaala/Update.txt") and len(sys.argv) > 2:
+            guf = sys.argv[2].encode()
         else:
             return self.send_error(404)
         self.send_response(200)

@@ -15,6 +15,8 @@ Public Class KnisaTests
         Assert.Equal("הרצל 1", My.Forms.frmMain.lblAddress.Text)
         Assert.Equal("חיפה", My.Forms.frmMain.lblCity.Text)
         Assert.Equal(30, Variables.YamimLeft)
+        ' The vendor's server names no newer version, so none is announced.
+        Assert.Null(Variables.IdkunNewAvailable)
 
         ' Closing writes the exit time into this entry's row.
         Kra(My.Forms.frmMain, "AdkenZmanSgiratTochna")
