@@ -13,6 +13,7 @@ Public Class frmNeches
     Dim sql As String
     Dim incDec As Integer
     Dim MaxRows As Integer
+    Dim ReloadAfterDelete As Boolean
 
     Private Sub frmNeches_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         con.ConnectionString = DbProvider + DbSource
@@ -108,7 +109,7 @@ Public Class frmNeches
         ' the list, so only modes 1 and 3 reach this check. After Me.Close the method still
         ' reaches the final con.Close, and closing a connection that is already closed does
         ' nothing.
-        If MaxRows = 1 Then
+        If MaxRows = 1 And Not ReloadAfterDelete Then
             If NechesPeulaIndikator = 3 Then
                 MsgBox("ישנו רק נכס אחד במסד הנתונים. הוסף נכס חדש כדי לבצע פעולת מחיקת נכס", MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.Critical, "קיים נכס אחד בלבד")
                 con.Close()
@@ -302,7 +303,7 @@ Public Class frmNeches
     ''' </summary>
     Private Sub KodNechesChadash()
         ds.Clear()
-        sql = "SELECT * FROM tblNeches"
+        sql = "SELECT * FROM tblNeches ORDER BY NechesId"
         da = New OleDb.OleDbDataAdapter(sql, con)
         da.Fill(ds, "KodNechesChadash")
         MaxRows = ds.Tables("KodNechesChadash").Rows.Count
@@ -448,7 +449,9 @@ Public Class frmNeches
             ' Reloads so the deleted property leaves the grid before row 0 is read. Delete mode
             ' closes the form when only one property exists, so at least one remains here. Item(0,
             ' 0) is then the hidden id of the first property by address, then city.
+            ReloadAfterDelete = True
             LoadNechasimList()
+            ReloadAfterDelete = False
             NechesIdChoose = dtgNechasim.Item(0, 0).Value.ToString
             NechesNivchar()
             Cursor = System.Windows.Forms.Cursors.Default

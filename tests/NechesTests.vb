@@ -101,6 +101,8 @@ Public Class NechesTests
                 Kra(f, "btnDelete_Click", Nothing, EventArgs.Empty)
             End Sub, DialogResult.Yes)
         Assert.Contains("המחיקה בוצעה בהצלחה", lstNirim)
+        ' The one property left is no reason for the "only one property" refusal after the fact.
+        Assert.DoesNotContain(lstNirim, Function(s) s.StartsWith("ישנו רק נכס אחד"))
         ' frmMain then moves to the first property left.
         Assert.Equal("הרצל 1", My.Forms.frmMain.lblAddress.Text)
         Assert.Equal(2L, NechesIdChoose)
