@@ -156,6 +156,7 @@ Public Class frmNov
 
         'First States
         Cursor.Current = Cursors.WaitCursor
+        Try
         conOD.Open()
         con.Open()
 
@@ -205,10 +206,12 @@ Public Class frmNov
         HafelNechesMeshudrag()
         NechesNivchar()
 
+        Finally
         'Close Connection
         conOD.Close()
         con.Close()
         Cursor.Current = Cursors.Default
+        End Try
         Me.Close()
     End Sub
 
@@ -271,12 +274,12 @@ Public Class frmNov
             daNN.Fill(dsNN, "SachGviyaShnati")
             MaxRowsNN = dsNN.Tables("SachGviyaShnati").Rows.Count
             'Shorve Takbulim
-            Dim ValTkbulim As Double = 0.0
+            Dim ValTkbulim As Decimal = 0D
             For incDecNN = 0 To MaxRowsNN - 1
-                ValTkbulim = ValTkbulim + dsNN.Tables("SachGviyaShnati").Rows(incDecNN).Item("Schum")
+                ValTkbulim = ValTkbulim + CDec(dsNN.Tables("SachGviyaShnati").Rows(incDecNN).Item("Schum"))
             Next incDecNN
 
-            If ValSchumShnati = ValTkbulim Then
+            If CDec(ValSchumShnati) = ValTkbulim Then
 
                 Dim daCbAdkun As New OleDbCommandBuilder(da)
 
@@ -300,6 +303,7 @@ Public Class frmNov
             On Error Resume Next
             lstShidrug.Items.Add("דירה: " & ValDira & " סך שנתי: " & ValSchumShnati & " לשנת: " & ValShana)
             lstShidrug.SelectedIndex = lstShidrug.Items.Count - 1
+            On Error GoTo 0
 
         Next incDec
     End Sub

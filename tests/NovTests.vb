@@ -21,13 +21,14 @@ Public Class NovTests
             "CREATE TABLE od.tblHotzaa (Hdate DATETIME, SugHotzaa TEXT, [Desc] TEXT, OfenTashlum TEXT, CheckNum TEXT, BankNum TEXT, SnifNum TEXT, CheshbonNum TEXT, PeraonDate DATETIME, Sapak TEXT, Kabala TEXT, Schum MONEY);" &
             "INSERT INTO od.tblUser VALUES (3.5,'Ownr','2019-01-01 00:00:00','2046-05-19 00:00:00','4321');" &
             "INSERT INTO od.tblAmuta VALUES ('הרצל 5','חיפה','33000',150,'2019-01-01 00:00:00');" &
-            "INSERT INTO od.tblCust (CustId,DiraNum,Lname,Tel1,Tel2,Fax) VALUES (7,1,'כהן','04-1','050-1','04-2'),(9,2,'לוי','04-3','050-2','04-4');" &
+            "INSERT INTO od.tblCust (CustId,DiraNum,Lname,Tel1,Tel2,Fax) VALUES (7,1,'כהן','04-1','050-1','04-2'),(9,2,'לוי','04-3','050-2','04-4'),(11,3,'מזרחי','04-5','050-3','04-6');" &
             "INSERT INTO od.tblAsefa VALUES (1,'2020-03-01 00:00:00','גינה','שתילה',5,1,'כן');" &
             "INSERT INTO od.tblShadarim VALUES ('משה');" &
             "INSERT INTO od.tblSugTruma VALUES ('ועד'),('שיפוץ');" &
             "INSERT INTO od.tblTruma (CustId,Tdate,SugTruma,OfenTashlum,Perut,PeraonDate,Shname,KabalaNum,Schum) VALUES " &
-            "(7,'2020-01-05 00:00:00','ועד','מזומן','ינואר','2020-01-05 00:00:00','משה',11,100),(9,'2020-02-05 00:00:00','ועד','מזומן','פברואר','2020-02-05 00:00:00','משה',12,50);" &
-            "INSERT INTO od.tblTaktzivShnaty VALUES (1,2020,100),(2,2020,600);" &
+            "(7,'2020-01-05 00:00:00','ועד','מזומן','ינואר','2020-01-05 00:00:00','משה',11,100),(9,'2020-02-05 00:00:00','ועד','מזומן','פברואר','2020-02-05 00:00:00','משה',12,50)," &
+            "(11,'2020-03-05 00:00:00','ועד','מזומן','מרץ','2020-03-05 00:00:00','משה',13,100.1),(11,'2020-04-05 00:00:00','ועד','מזומן','אפריל','2020-04-05 00:00:00','משה',14,200.2);" &
+            "INSERT INTO od.tblTaktzivShnaty VALUES (1,2020,100),(2,2020,600),(3,2020,300.3);" &
             "INSERT INTO od.tblHotzaa (Hdate,SugHotzaa,[Desc],OfenTashlum,PeraonDate,Sapak,Kabala,Schum) VALUES " &
             "('2020-04-01 00:00:00','חשמל','מדרגות','מזומן','2020-04-01 00:00:00','חברת חשמל','1',80),('2020-05-01 00:00:00','חשמל','לובי','מזומן','2020-05-01 00:00:00','חברת חשמל','2',20)", strYashan)
 
@@ -61,6 +62,8 @@ Public Class NovTests
         Dim dtGviya = Sql("SELECT DiraNum,Shana,SchumShnati,Jan01,Dec12 FROM tblGviya WHERE NechesId=@p0 ORDER BY DiraNum", lngNeches)
         Assert.Equal({1, 2020, 100.0, True, True}, dtGviya.Rows(0).ItemArray)
         Assert.Equal({2, 2020, 600.0, False, False}, dtGviya.Rows(1).ItemArray)
+        ' Paid in full in parts with fractions.
+        Assert.Equal({3, 2020, 300.3, True, True}, dtGviya.Rows(2).ItemArray)
         Assert.Equal(1, Sql("SELECT SugHotzaa FROM tblSugHotzaa WHERE NechesId=@p0", lngNeches).Rows.Count)
         Assert.Equal({"לובי", 20.0}, Sql("SELECT Perut,Schum FROM tblHotzaot WHERE NechesId=@p0 ORDER BY Hdate", lngNeches).Rows(1).ItemArray)
         IO.File.Delete(strYashan)
