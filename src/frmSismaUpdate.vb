@@ -38,15 +38,18 @@ Public Class frmSismaUpdate
             txtNewSisma.Text = ""
         Else
             con.Open()
-            ds.Clear()
-            sql = "SELECT * FROM tblUser WHERE PasValid = ?"
-            da = New OleDb.OleDbDataAdapter(sql, con)
-            da.SelectCommand.Parameters.AddWithValue("?", lblSismaCurrent.Text)
-            da.Fill(ds, "Idkun")
-            Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(da)
-            ds.Tables("Idkun").Rows(0).Item(5) = txtNewSisma.Text
-            da.Update(ds, "Idkun")
-            con.Close()
+            Try
+                ds.Clear()
+                sql = "SELECT * FROM tblUser WHERE PasValid = ?"
+                da = New OleDb.OleDbDataAdapter(sql, con)
+                da.SelectCommand.Parameters.AddWithValue("?", lblSismaCurrent.Text)
+                da.Fill(ds, "Idkun")
+                Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(da)
+                ds.Tables("Idkun").Rows(0).Item(5) = txtNewSisma.Text
+                da.Update(ds, "Idkun")
+            Finally
+                con.Close()
+            End Try
             MsgBox("שמירת הסיסמא החדשה בוצעה בהצלחה", vbOKOnly, "שמירה")
             Me.Close()
         End If
