@@ -114,6 +114,7 @@ Partial Public Class frmTakbulim
     Private Sub LoadVMembers()
         cmbVMembers.Items.Clear()
         con.Open()
+        Try
         dsVM.Clear()
         sqlVM = "SELECT VMemberNameId,NechesId,VMemberName FROM tblVaadMembers " & _
                 "WHERE NechesId = ? ORDER BY VmemberName"
@@ -130,7 +131,9 @@ Partial Public Class frmTakbulim
             cmbVMembers.Items.Add(dsVM.Tables("VmemberList").Rows(incDecVM).Item("VMemberName"))
         Loop
         cmbVMembers.Text = "הנהלה"
-        con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
 
