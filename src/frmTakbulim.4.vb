@@ -265,7 +265,7 @@ Partial Public Class frmTakbulim
         If con.State = ConnectionState.Closed Then
             con.Open()
         End If
-        On Error Resume Next
+        On Error GoTo LoadError
 
         ds.Clear() 'Clears The Dataset
         sql = "SELECT tblTakbulim.TakbulId,tblDayarim.NechesId,tblDayarim.DayarId,Tdate,tblTakbulim.Pdate,tblDayarim.DiraNum," &
@@ -331,6 +331,10 @@ Partial Public Class frmTakbulim
             .Columns(12).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
             .Columns(12).ReadOnly = True
         End With
+        con.Close()
+        Exit Sub
+LoadError:
+        MsgBox(Err.Description, 16 + 0 + 1048576 + 524288, "שגיאה")
         con.Close()
     End Sub
 
