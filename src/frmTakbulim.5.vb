@@ -46,6 +46,7 @@ Partial Public Class frmTakbulim
         ' Opened here and kept open through Fill and Update. It is closed before ShmorGviyaShnati,
         ' whose adapters open and close it themselves.
         con.Open()
+        Try
 
         dsTU.Clear()
         sqlTU = "SELECT TakbulId,Tdate,SugTakbul,OfenTashlum,Perut,CheckNum,BankNum,SnifNum,CheshbonNum,Pdate,VaadMember,Schum,KabalaNum FROM tblTakbulim WHERE TakbulId = " & TakbulIdChoose
@@ -70,8 +71,9 @@ Partial Public Class frmTakbulim
         dsTU.Tables("IdkunTakbulKayam").Rows(0).Item("Schum") = txtSchum.Text
         dsTU.Tables("IdkunTakbulKayam").Rows(0).Item("VaadMember") = cmbVMembers.Text
         daTU.Update(dsTU, "IdkunTakbulKayam")
-
-        con.Close()
+        Finally
+            con.Close()
+        End Try
         ' The yearly record is saved after the payment row. A failure here leaves the payment
         ' already written.
         ShmorGviyaShnati()
