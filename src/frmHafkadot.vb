@@ -504,7 +504,7 @@ Public Class frmHafkadot
 
             con.Close()
 
-            MsgBox("פרטי חשבון בנק הועד עודכנו בהצלחה", MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטי חשבון")
+            MsgBox("פרטי חשבון בנק הועד עודכנו בהצלחה", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטי חשבון")
         End If
     End Sub
 
