@@ -254,6 +254,7 @@ Public Class frmHotzaot
         If Not BdokPirteyHotzaa() Then Exit Sub
 
         con.Open()
+        Try
         dsHU.Clear()
         sqlHU = "SELECT HotzaaId,Hdate,SugHotzaa,Perut,OfenTashlum,CheckNum,BankNum,SnifNum,CheshbonNum,Pdate,Sapak,Kabala,Schum " & _
                 "FROM tblHotzaot WHERE HotzaaId = ?"
@@ -264,7 +265,9 @@ Public Class frmHotzaot
         Dim huBuilder = New OleDbCommandBuilder(daHU)
         HaavarSadotLeShura(dsHU.Tables("IdkunHotzaaKayemet").Rows(0))
         daHU.Update(dsHU, "IdkunHotzaaKayemet")
-        con.Close()
+        Finally
+            con.Close()
+        End Try
         MsgBox("פרטי ההוצאה עודכנו בהצלחה", vbInformation, "עדכון פרטי הוצאה קיימת")
 
         btnShow_Click(sender, e)
