@@ -120,9 +120,7 @@ Partial Public Class frmTakbulim
 
         For i = 1 To InputTextLeng Step 1
             If Mid(txtSearch.Text, i, 1) = """" Or Mid(txtSearch.Text, i, 1) = "'" Then
-                ' Style 16 + 0 + 1048576 + 524288 is critical icon, OK button, right-to-left
-                ' reading and right alignment, for the Hebrew message.
-                MsgBox("שים לב !" & vbCrLf & "לא ניתן להשתמש בקיצורים בכתיבת הטקסט", 16 + 0 + 1048576 + 524288, "שגיאת טקסט")
+                MsgBox("שים לב !" & vbCrLf & "לא ניתן להשתמש בקיצורים בכתיבת הטקסט", vbCritical + vbOKOnly + vbMsgBoxRtlReading + vbMsgBoxRight, "שגיאת טקסט")
                 txtSearch.Focus()
                 Exit Sub
             End If
@@ -334,7 +332,7 @@ Partial Public Class frmTakbulim
         con.Close()
         Exit Sub
 LoadError:
-        MsgBox(Err.Description, 16 + 0 + 1048576 + 524288, "שגיאה")
+        MsgBox(Err.Description, vbCritical + vbOKOnly + vbMsgBoxRtlReading + vbMsgBoxRight, "שגיאה")
         con.Close()
     End Sub
 
@@ -538,7 +536,7 @@ LoadError:
         'SQl injection control-------------------------------
         For i = 1 To InputTextLeng Step 1
             If Mid(txtSearch.Text, i, 1) = """" Or Mid(txtSearch.Text, i, 1) = "'" Then
-                MsgBox("שים לב !" & vbCrLf & "לא ניתן להשתמש בקיצורים בכתיבת הטקסט", 16 + 0 + 1048576 + 524288, "שגיאת טקסט")
+                MsgBox("שים לב !" & vbCrLf & "לא ניתן להשתמש בקיצורים בכתיבת הטקסט", vbCritical + vbOKOnly + vbMsgBoxRtlReading + vbMsgBoxRight, "שגיאת טקסט")
                 txtSearch.Focus()
                 Exit Sub
             End If
