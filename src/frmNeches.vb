@@ -321,11 +321,11 @@ Public Class frmNeches
         da.Fill(ds, "SugTakbul")
         Dim cb As OleDb.OleDbCommandBuilder
         cb = New OleDb.OleDbCommandBuilder(da)
-        Dim Hodaa As DataRow
-        Hodaa = ds.Tables("SugTakbul").NewRow()
-        Hodaa("NechesId") = NechesIdChadash
-        Hodaa("SugTakbul") = "ועד בית"
-        ds.Tables("SugTakbul").Rows.Add(Hodaa)
+        Dim drChadash As DataRow
+        drChadash = ds.Tables("SugTakbul").NewRow()
+        drChadash("NechesId") = NechesIdChadash
+        drChadash("SugTakbul") = "ועד בית"
+        ds.Tables("SugTakbul").Rows.Add(drChadash)
         da.Update(ds, "SugTakbul")
     End Sub
     Private Sub HosefVcheshbonChadash()
@@ -335,15 +335,15 @@ Public Class frmNeches
         da.Fill(ds, "Vcheshbon")
         Dim cb As OleDb.OleDbCommandBuilder
         cb = New OleDb.OleDbCommandBuilder(da)
-        Dim Hodaa As DataRow
-        Hodaa = ds.Tables("Vcheshbon").NewRow()
-        Hodaa("NechesId") = NechesIdChadash
-        Hodaa("ItratPticha") = "0"
-        Hodaa("PtichaDate") = Today.Date
-        Hodaa("BankNum") = "0"
-        Hodaa("SnifNum") = "0"
-        Hodaa("CheshbonNum") = "0"
-        ds.Tables("Vcheshbon").Rows.Add(Hodaa)
+        Dim drChadash As DataRow
+        drChadash = ds.Tables("Vcheshbon").NewRow()
+        drChadash("NechesId") = NechesIdChadash
+        drChadash("ItratPticha") = "0"
+        drChadash("PtichaDate") = Today.Date
+        drChadash("BankNum") = "0"
+        drChadash("SnifNum") = "0"
+        drChadash("CheshbonNum") = "0"
+        ds.Tables("Vcheshbon").Rows.Add(drChadash)
         da.Update(ds, "Vcheshbon")
     End Sub
     Private Sub HosefSugHotzaaChadash()
@@ -353,36 +353,36 @@ Public Class frmNeches
         da.Fill(ds, "SugHotzaa")
         Dim cb As OleDb.OleDbCommandBuilder
         cb = New OleDb.OleDbCommandBuilder(da)
-        Dim Hodaa As DataRow
-        Hodaa = ds.Tables("SugHotzaa").NewRow()
-        Hodaa("NechesId") = NechesIdChadash
-        Hodaa("SugHotzaa") = "שונות"
-        ds.Tables("SugHotzaa").Rows.Add(Hodaa)
+        Dim drChadash As DataRow
+        drChadash = ds.Tables("SugHotzaa").NewRow()
+        drChadash("NechesId") = NechesIdChadash
+        drChadash("SugHotzaa") = "שונות"
+        ds.Tables("SugHotzaa").Rows.Add(drChadash)
         da.Update(ds, "SugHotzaa")
     End Sub
     Private Sub HosefDayarChadash()
         ds.Clear()
         sql = "SELECT NechesId, DiraNum, Dayar1, Dayar2, Lname, Status, Paeil, Tel, Pel, Avoda, Email, Remark FROM tblDayarim;"
         da = New OleDb.OleDbDataAdapter(sql, con)
-        da.Fill(ds, "nunu")
+        da.Fill(ds, "DayarimNew")
         Dim cb As OleDb.OleDbCommandBuilder
         cb = New OleDb.OleDbCommandBuilder(da)
-        Dim Hodaa As DataRow
-        Hodaa = ds.Tables("nunu").NewRow()
-        Hodaa("NechesId") = NechesIdChadash
-        Hodaa("DiraNum") = 1
-        Hodaa("Dayar1") = "אלמוני"
-        Hodaa("Dayar2") = "אלמונית"
-        Hodaa("Lname") = "פלוני"
-        Hodaa("Status") = "בעל בית"
-        Hodaa("Paeil") = "כן"
-        Hodaa("Tel") = "00-0000000"
-        Hodaa("Pel") = "000-0000000"
-        Hodaa("Avoda") = "00-0000000"
-        Hodaa("Email") = "None"
-        Hodaa("Remark") = "ללא הערות"
-        ds.Tables("nunu").Rows.Add(Hodaa)
-        da.Update(ds, "nunu")
+        Dim drChadash As DataRow
+        drChadash = ds.Tables("DayarimNew").NewRow()
+        drChadash("NechesId") = NechesIdChadash
+        drChadash("DiraNum") = 1
+        drChadash("Dayar1") = "אלמוני"
+        drChadash("Dayar2") = "אלמונית"
+        drChadash("Lname") = "פלוני"
+        drChadash("Status") = "בעל בית"
+        drChadash("Paeil") = "כן"
+        drChadash("Tel") = "00-0000000"
+        drChadash("Pel") = "000-0000000"
+        drChadash("Avoda") = "00-0000000"
+        drChadash("Email") = "None"
+        drChadash("Remark") = "ללא הערות"
+        ds.Tables("DayarimNew").Rows.Add(drChadash)
+        da.Update(ds, "DayarimNew")
     End Sub
     Private Sub HosefVMemberChadash()
         ds.Clear()
@@ -391,11 +391,11 @@ Public Class frmNeches
         da.Fill(ds, "Vmembers")
         Dim cb As OleDb.OleDbCommandBuilder
         cb = New OleDb.OleDbCommandBuilder(da)
-        Dim Hodaa As DataRow
-        Hodaa = ds.Tables("Vmembers").NewRow()
-        Hodaa("NechesId") = NechesIdChadash
-        Hodaa("VMemberName") = "הנהלה"
-        ds.Tables("Vmembers").Rows.Add(Hodaa)
+        Dim drChadash As DataRow
+        drChadash = ds.Tables("Vmembers").NewRow()
+        drChadash("NechesId") = NechesIdChadash
+        drChadash("VMemberName") = "הנהלה"
+        ds.Tables("Vmembers").Rows.Add(drChadash)
         da.Update(ds, "Vmembers")
     End Sub
 #End Region

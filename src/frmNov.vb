@@ -643,9 +643,9 @@ Public Class frmNov
             ds.Clear()
             sql = "SELECT NechesId, DiraNum, Dayar1, Dayar2, Lname, Status, Paeil, Tel, Pel, Avoda, Email, Remark FROM tblDayarim;"
             da = New OleDbDataAdapter(sql, con)
-            da.Fill(ds, "nunu")
+            da.Fill(ds, "DayarimNew")
             Dim daCbNew As New OleDbCommandBuilder(da)
-            Dim drDayarimNew As DataRow = ds.Tables("nunu").NewRow
+            Dim drDayarimNew As DataRow = ds.Tables("DayarimNew").NewRow
             drDayarimNew.Item("NechesId") = NechesIdChadash
             drDayarimNew.Item("DiraNum") = dsOD.Tables("KamutDayarim").Rows(incDecOD).Item("DiraNum")
             drDayarimNew.Item("Dayar1") = dsOD.Tables("KamutDayarim").Rows(incDecOD).Item("Dayar1")
@@ -662,8 +662,8 @@ Public Class frmNov
             lstShidrug.Items.Add(dsOD.Tables("KamutDayarim").Rows(incDecOD).Item("Lname"))
             lstShidrug.SelectedIndex = lstShidrug.Items.Count - 1
 
-            ds.Tables("nunu").Rows.Add(drDayarimNew)
-            da.Update(ds, "nunu")
+            ds.Tables("DayarimNew").Rows.Add(drDayarimNew)
+            da.Update(ds, "DayarimNew")
         Next incDecOD
     End Sub
     Private Sub MisparDayarimInOldDb()
