@@ -352,11 +352,17 @@ Partial Public Class frmDayarim
         DataRowIndex = dtgAsefotDayarimList.CurrentRow.Index
         Temp = 0
 
-        On Error Resume Next
-        ' On Error Resume Next: a failed conversion leaves the previous AsefaIdChoose in place.
-        AsefaIdChoose = CType(dtgAsefotDayarimList.Item(Temp, DataRowIndex).Value.ToString, Int64)
+        ' A cell that will not convert, or a failed query, leaves no meeting shown and the
+        ' connection closed.
+        Try
+            AsefaIdChoose = CType(dtgAsefotDayarimList.Item(Temp, DataRowIndex).Value.ToString, Int64)
 
-        HatzegPirteyAsefa()
+            HatzegPirteyAsefa()
+            TableLayoutPanel5.Visible = True
+        Catch ex As Exception
+            con.Close()
+            TableLayoutPanel5.Visible = False
+        End Try
     End Sub
     '-------------------------------------------------------------------------------------------------------------------------
 
