@@ -48,6 +48,7 @@ Public Class frmEmail
         Dim mail As New MailMessage()
 
         Dim newSmtpClient As New SmtpClient(My.Settings.SmtpHost)
+        Try
         ' The user types only the name part, and Label2 shows the fixed domain. The full address
         ' serves as both the sender and the SMTP login.
         Dim FromEmailId As String = txtSenderEmail.Text & "@gmail.com"
@@ -82,7 +83,6 @@ Public Class frmEmail
         ' attempt only, whether it succeeds or not. btnGibuyNov must be pressed again to reattach
         ' it.
         NovDbIndicator = 0
-        Try
             newSmtpClient.EnableSsl = True
             newSmtpClient.Credentials = New System.Net.NetworkCredential(FromEmailId, txtSismaEmail.Text)
             ' With EnableSsl on port 587 the client starts TLS after connecting.

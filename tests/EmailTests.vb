@@ -1,5 +1,5 @@
 ' E-mail (frmEmail): a send to a local SMTP server (tests/SharatDoar.py, STARTTLS with the certificate
-' that .ci/test makes and trusts), the saved password, and the refusal of an empty address.
+' that .ci/test makes and trusts), the saved password, and the refusal of an empty or broken address list.
 Public Class EmailTests
 
     Private Shared ReadOnly Nativ As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/"
@@ -74,6 +74,10 @@ Public Class EmailTests
         frm.txtTo.Text = ""
         frm.txtSubject.Text = "נושא"
         Assert.Equal({"יש להוסיף נמענים לקבלת דואר אלקטרוני"}, HafelVeSgor(Sub() frm.btnSend.PerformClick()))
+        Assert.True(frm.Visible)
+        ' A list that ends in a comma is not sent either: the error shows, and the form stays open.
+        frm.txtTo.Text = "a@dayar.example,"
+        Assert.Contains("ArgumentException", Assert.Single(HafelVeSgor(Sub() frm.btnSend.PerformClick())))
         Assert.True(frm.Visible)
         frm.Close()
     End Sub

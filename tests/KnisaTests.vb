@@ -36,6 +36,13 @@ Public Class KnisaTests
         Assert.Contains("נראה שמסד הנתונים נפרץ", Assert.Single(lstNirim))
         Assert.False(My.Forms.frmMain.Visible)
         Assert.Equal(1L, Sql("SELECT COUNT(*) FROM tblEntries").Rows(0)(0))
+
+        ' A database that can't be read (here, without the agent's row) ends the start the same way.
+        BsisNetunimChadash()
+        Sql("DELETE FROM tblSochen")
+        lstNirim = HafelVeSgor(Sub() My.Forms.frmSismatKnisa.Show())
+        Assert.Contains("לא ניתן להתחבר אל מסד הנתונים", Assert.Single(lstNirim))
+        Assert.False(My.Forms.frmMain.Visible)
     End Sub
 
     <Fact>
